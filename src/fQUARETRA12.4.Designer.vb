@@ -1,0 +1,4 @@
+Partial Class fQUARETRA12
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class fQUARETRA9B
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rbTEX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents LF7ade As System.Windows.Forms.Label
+    Friend WithEvents LF7ad As System.Windows.Forms.Label
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents butsdse4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdse5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdse2 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdse3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdse1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdsd4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdsd5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdsd2 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdsd3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdsd1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdsd0 As System.Windows.Forms.PictureBox
+    Friend WithEvents LF3ade As System.Windows.Forms.Label
+    Friend WithEvents LF3ad As System.Windows.Forms.Label
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents butspe4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspe5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspe2 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspe3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspe1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspd4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspd5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspd2 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspd3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspd1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butspd0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents cbED1 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbED3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbED2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LF17de As System.Windows.Forms.Label
+    Friend WithEvents LF17d As System.Windows.Forms.Label
+    Friend WithEvents bf17d1 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf17d3 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf17d2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf17d5 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class fQUARETRA9E
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents bcrd4 As System.Windows.Forms.PictureBox
+    Friend WithEvents bcre1 As System.Windows.Forms.PictureBox
+    Friend WithEvents bcre2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf10e3 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf10e1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF9E4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF9E5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF9E2 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF9E3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsde1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF9E1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF8E5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF8E2 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF8E3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF8E1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdd5 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdd4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsde4 As System.Windows.Forms.PictureBox
+    Friend WithEvents bcre3 As System.Windows.Forms.PictureBox
+    Friend WithEvents butF8E4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsdd2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf16d0 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf14d0 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf16d4 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf16d5 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf16d2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf16d3 As System.Windows.Forms.PictureBox
+    Friend WithEvents bcre5 As System.Windows.Forms.PictureBox
+    Friend WithEvents bcre4 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsde3 As System.Windows.Forms.PictureBox
+    Friend WithEvents bcrd5 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf16d1 As System.Windows.Forms.PictureBox
+    Friend WithEvents butsde2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf15d0 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf15d4 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf15d5 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf15d2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf15d3 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf15d1 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf13d0 As System.Windows.Forms.PictureBox
+    Friend WithEvents bf14d5 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents LF16de As Label
+    Friend WithEvents LF15de As Label
+    Friend WithEvents LF14de As Label
+    Friend WithEvents LF13de As Label
+    Friend WithEvents LF16d As Label
+    Friend WithEvents LF14d As Label
+    Friend WithEvents LF15d As Label
+    Friend WithEvents LF13d As Label
+    Friend WithEvents LF12de As Label
+End Class
