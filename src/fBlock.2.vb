@@ -76,8 +76,8 @@ Partial Public Class fBlock
     ''' <summary>
     ''' "None" is the starting text for each selection, not an empty string.
     ''' </summary>
-    Dim SelectedLM As String = "None"
-    Dim SelectedLMs As String = "None"
+    Public SelectedLM As String = "None"
+    Public SelectedLMs As String = "None"
     Dim SelectedDM As String = "None"
     Dim SelectedLink As String = "None"
 
@@ -96,7 +96,7 @@ Partial Public Class fBlock
     Dim VERSION As String = "1.0"
 
     'set images
-    Dim dynamicloc As String = System.Windows.Forms.Application.StartupPath & "\resources\"
+    Dim dynamicloc As String = System.Windows.Forms.Application.StartupPath & (IO.Path.DirectorySeparatorChar & "resources" & IO.Path.DirectorySeparatorChar)
 
     Dim configfile As String = dynamicloc & "configtmh12.cfg"
 
@@ -427,7 +427,7 @@ Partial Public Class fBlock
     ''' <summary>
     ''' Starts at 0 for each new form instance.
     ''' </summary>
-    Dim oSaveStatus As Integer = 0
+    Public oSaveStatus As Integer = 0
 
     ''' <summary>
     ''' By the time this runs, all field initializers above have run: files are opened and images

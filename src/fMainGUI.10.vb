@@ -1,7 +1,6 @@
 Imports System.Math
 Imports System.Object
 Imports System.Double
-Imports System.String
 Imports AForge.Video.DirectShow
 Partial Public Class fMainGUI
     Inherits System.Windows.Forms.Form

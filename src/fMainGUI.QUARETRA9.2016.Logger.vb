@@ -92,16 +92,11 @@ Partial Public Class fMainGUI
 
     ''' <summary>
     ''' These cursor fields are set before InitializeComponent runs. A missing .cur file in the
-    ''' startup folder makes LoadCursorFromFile return a zero handle, and the Cursor constructor
-    ''' then throws, so the form cannot be created.
+    ''' startup folder makes the Cursor constructor throw, so the form cannot be created.
     ''' </summary>
-    Public zoominCursor As Cursor = New Cursor(LoadCursorFromFile(Application.StartupPath & "\zoomin.cur"))
-    Public zoomoutCursor As Cursor = New Cursor(LoadCursorFromFile(Application.StartupPath & "\zoomout.cur"))
-    Public PointCursor As Cursor = New Cursor(LoadCursorFromFile(Application.StartupPath & "\arrow_r.cur"))
-
-    <System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="LoadCursorFromFile")>
-    Private Shared Function LoadCursorFromFile(ByVal fileName As String) As IntPtr
-    End Function
+    Public zoominCursor As Cursor = New Cursor(IO.Path.Combine(Application.StartupPath, "zoomin.cur"))
+    Public zoomoutCursor As Cursor = New Cursor(IO.Path.Combine(Application.StartupPath, "zoomout.cur"))
+    Public PointCursor As Cursor = New Cursor(IO.Path.Combine(Application.StartupPath, "arrow_r.cur"))
 
     Public Sub New()
         InitializeComponent()

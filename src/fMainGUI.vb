@@ -188,12 +188,4 @@ Partial Public Class fMainGUI
     ''' </summary>
     <DllImport("GDI32.DLL", EntryPoint:="BitBlt", CharSet:=CharSet.Auto, SetLastError:=True)> Public Shared Function BitBlt(ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As System.Int32) As Boolean
     End Function
-    ''' <summary>
-    ''' Loads a .cur or .ani file and returns its cursor handle, or IntPtr.Zero if the file cannot
-    ''' be read. Check for zero before wrapping the handle in a Cursor. The CharSet is left at its
-    ''' default, so the path is marshalled as ANSI and names outside the current code page may not
-    ''' resolve. Without SetLastError, the Win32 error code after a failure is not reliable.
-    ''' </summary>
-    <DllImport("user32.dll", EntryPoint:="LoadCursorFromFile")> Private Shared Function LoadCursorFromFile(ByVal fileName As String) As IntPtr
-    End Function
 End Class

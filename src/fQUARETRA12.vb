@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 Partial Public Class fQUARETRA12
     Inherits System.Windows.Forms.Form
 
-    Public Shared dynamicloc As String = Application.StartupPath + "\resources\"
+    Public Shared dynamicloc As String = Application.StartupPath + (IO.Path.DirectorySeparatorChar & "resources" & IO.Path.DirectorySeparatorChar)
     Public Shared configfile As String = dynamicloc + "configtmh12.cfg"
 
     Dim bUseGPS As Boolean = False
@@ -18,7 +18,7 @@ Partial Public Class fQUARETRA12
     Dim SelectedDM As String = "None"
     Dim SelectedLink As String = "None"
     Dim serialreg As Boolean = False
-    Dim bCancel As Boolean = False
+    Public bCancel As Boolean = False
     Dim prevselectedindex As Long = -1
     Dim bsurveystarted As Boolean = False
     Dim bfirstcoordinate As Boolean = True
@@ -34,17 +34,17 @@ Partial Public Class fQUARETRA12
     Dim oInventoryReader As StreamReader = New StreamReader(fInventory)
     Dim fRoadList As String = Application.StartupPath + "\ROADLIST_#Aganang.txt"
 
-    Dim GeneralPerformance1 As String = "/"
-    Dim GravQuantity As String = "/"
-    Dim GravQuality As String = "/"
-    Dim RoadProfile As String = "/"
-    Dim RidingQuality As String = "/"
-    Dim Drainage As String = "/"
-    Dim Influencefactors As String = "/"
-    Dim Moisture As String = "/"
-    Dim sRidingQualityIF As String = "000000"
-    Dim sMaintenanceAction As String = "000000"
-    Dim sIsolatedProblems As String = "000000"
+    Public GeneralPerformance1 As String = "/"
+    Public GravQuantity As String = "/"
+    Public GravQuality As String = "/"
+    Public RoadProfile As String = "/"
+    Public RidingQuality As String = "/"
+    Public Drainage As String = "/"
+    Public Influencefactors As String = "/"
+    Public Moisture As String = "/"
+    Public sRidingQualityIF As String = "000000"
+    Public sMaintenanceAction As String = "000000"
+    Public sIsolatedProblems As String = "000000"
     Dim ietsfalse As Boolean = False
 
     Public Sub New()

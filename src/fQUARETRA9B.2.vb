@@ -63,11 +63,11 @@ Partial Public Class fQUARETRA9B
     Dim oInventoryReader As New System.IO.StreamReader(fInventory)
     Public VERSION As String = "1.0"
     ''' <summary>
-    ''' The trailing backslash lets configfile append a bare file name. This field must stay
+    ''' The trailing separator lets configfile append a bare file name. This field must stay
     ''' declared above configfile, or configfile would be built from Nothing and point at a bare
     ''' file name.
     ''' </summary>
-    Public dynamicloc As String = Application.StartupPath & "\resources\"
+    Public dynamicloc As String = Application.StartupPath & (IO.Path.DirectorySeparatorChar & "resources" & IO.Path.DirectorySeparatorChar)
     Public configfile As String = dynamicloc & "configtmh12.cfg"
 
 

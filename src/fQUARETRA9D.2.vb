@@ -66,7 +66,7 @@ Partial Public Class fQUARETRA9D
     Dim oInventoryReader As StreamReader = New StreamReader(fInventory)
 
     Public VERSION As String = "1.0"
-    Public dynamicloc As String = Application.StartupPath + "\resources\"
+    Public dynamicloc As String = Application.StartupPath + (IO.Path.DirectorySeparatorChar & "resources" & IO.Path.DirectorySeparatorChar)
     ''' <summary>
     ''' This depends on dynamicloc being declared above it. If the order were swapped, dynamicloc
     ''' would still be Nothing and the path would be just "configtmh12.cfg".

@@ -70,7 +70,7 @@ Partial Public Class fQUARETRA9E
     Private oInventoryReader As StreamReader = New StreamReader(fInventory)
 
     Public VERSION As String = "1.0"
-    Public dynamicloc As String = Application.StartupPath + "\resources\"
+    Public dynamicloc As String = Application.StartupPath + (IO.Path.DirectorySeparatorChar & "resources" & IO.Path.DirectorySeparatorChar)
     ''' <summary>
     ''' Relies on dynamicloc being initialized first and ending in a backslash. For example, a
     ''' startup path of C:\App gives C:\App\resources\configtmh12.cfg.

@@ -1,0 +1,22 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Xvfb with Mono.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/LansaZo.Tests/LansaZo.Tests.vbproj -nologo -v q || exit 1
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1600x1000x24 >/dev/null 2>&1 &
+  xvfb=$!
+  trap 'kill $xvfb 2>/dev/null' EXIT
+  export DISPLAY=:97
+  sleep 2
+fi
+cd tests/LansaZo.Tests/bin/Debug/net48
+# The runner sits next to LansaZo.exe, so Application.StartupPath is the program's folder.
+MONO_IOMAP=all LANG=C LC_ALL=C mono xunit.console.exe LansaZo.Tests.dll "$@" 2>&1 | tee /tmp/lansazo-tests.log
+rc=${PIPESTATUS[0]}
+total=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/lansazo-tests.log | tail -1)
+if [ -n "$total" ]; then
+  read -r t e f s <<<"$(echo "$total" | grep -o '[0-9]\+' | tr '\n' ' ')"
+  echo "tests: $((t - e - f - s)) passed, $((f + e)) failed, $s skipped"
+fi
+exit $rc
