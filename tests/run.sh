@@ -12,9 +12,9 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 cd tests/LansaZo.Tests/bin/Debug/net48
 # The runner sits next to LansaZo.exe, so Application.StartupPath is the program's folder.
-MONO_IOMAP=all LANG=C LC_ALL=C mono xunit.console.exe LansaZo.Tests.dll "$@" 2>&1 | tee /tmp/lansazo-tests.log
+MONO_IOMAP=all LANG=C LC_ALL=C mono xunit.console.exe LansaZo.Tests.dll "$@" 2>&1 | tee tests.log
 rc=${PIPESTATUS[0]}
-total=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/lansazo-tests.log | tail -1)
+total=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' tests.log | tail -1)
 if [ -n "$total" ]; then
   read -r t e f s <<<"$(echo "$total" | grep -o '[0-9]\+' | tr '\n' ' ')"
   echo "tests: $((t - e - f - s)) passed, $((f + e)) failed, $s skipped"
