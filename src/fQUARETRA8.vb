@@ -1,9 +1,11 @@
 Public Class fQUARETRA8
     ''' <summary>
-    ''' The kernel32 Beep call does not return until the tone ends, so a 500 ms correction beep
-    ''' holds the form for half a second.
+    ''' Sounds the tone through the console beep, which takes the same frequency and duration.
     ''' </summary>
-    Private Declare Function Beep Lib "kernel32" (ByVal soundFrequency As Integer, ByVal soundDuration As Integer) As Integer
+    Private Function Beep(ByVal soundFrequency As Integer, ByVal soundDuration As Integer) As Integer
+        Console.Beep(soundFrequency, soundDuration)
+        Return 1
+    End Function
 
     ''' <summary>
     ''' Dimensions are minute 1-12, 15-second slot 1-4 and column 0-24. Column 0 is the "used" flag.
@@ -552,11 +554,37 @@ Public Class fQUARETRA8
         lonD = Math.Abs(Val(fMain.llon.Text))
 
         If fMain.bUseGPS = True Then
-
+            tTC_GPS.Text = Format(latD, "#0.0000000") & "," & Format(lonD, "#0.0000000")
         Else
             MsgBox("GPS Unit not connected")
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Writes the site information and the rows of the count report to
+    ''' &lt;data&gt;\&lt;road&gt;#QUARETRA8#&lt;date&gt;.txt.
+    ''' </summary>
+    Private Sub ButSave_Click(sender As Object, e As EventArgs) Handles ButSave.Click
+        Dim sFile As String = fMain.tDataDirectoryData.Text & "\" & tTC_Road.Text & "#QUARETRA8#" & Format(Now, "yyyy-MM-dd") & ".txt"
+
+        Using sw As New System.IO.StreamWriter(sFile)
+            sw.WriteLine("District Municipality=" & tTC_DM.Text)
+            sw.WriteLine("Local Municipality=" & tTC_LM.Text)
+            sw.WriteLine("Village=" & tTC_Village.Text)
+            sw.WriteLine("Road=" & tTC_Road.Text)
+            sw.WriteLine("km Position=" & tTC_km.Text)
+            sw.WriteLine("Description=" & tTC_Description.Text)
+            sw.WriteLine("Operator=" & tTC_Operator.Text)
+            sw.WriteLine("Direction=" & tTC_Direction.Text)
+            sw.WriteLine("GPS=" & tTC_GPS.Text)
+            sw.WriteLine("Date=" & tTC_Date.Text)
+            sw.WriteLine("Day of Week=" & tTC_DOW.Text)
+            For Each sRow As String In ListReport.Items
+                sw.WriteLine(sRow)
+            Next
+        End Using
+        MsgBox("Traffic count saved to: " & sFile)
     End Sub
 
     Private Sub GroupBox3_Enter(sender As Object, e As EventArgs) Handles GroupBox3.Enter

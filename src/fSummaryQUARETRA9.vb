@@ -6,7 +6,7 @@ Public Class fSummaryQUARETRA9
     Private curLink As String
     Private curDate As String
     Private curYear As String
-    Private mRootPath As String = "C:\"
+    Private mRootPath As String = IO.Path.GetPathRoot(Application.StartupPath)
     'get all drives attached to Computer
     Public Function ListAllDrives() As String()
         'Uses Directory Class- accesses the GetLogicalDrives method to get names of drives
@@ -188,7 +188,7 @@ Public Class fSummaryQUARETRA9
             End If
             curDate = s
             ' The year is the first four characters of the Date value. For example, a value
-            ' starting "2016" files the images under c:\TS\Data\2016.
+            ' starting "2016" files the images under <RootPath>TS\Data\2016.
             curYear = Mid(s, 1, 4)
         End If
         If sList = "Data" Then
@@ -204,17 +204,17 @@ Public Class fSummaryQUARETRA9
 
     Private Sub butBuildDatabase_Click(sender As System.Object, e As System.EventArgs) Handles butBuildDatabase.Click
         Dim fname As String
-        If Dir("c:\TS", FileAttribute.Directory) = "" Then
-            MkDir("c:\TS")
-            Me.List1.Items.Add("Created c:\TS")
+        If Dir(mRootPath & "TS", FileAttribute.Directory) = "" Then
+            MkDir(mRootPath & "TS")
+            Me.List1.Items.Add("Created " & mRootPath & "TS")
         Else
-            Me.List1.Items.Add("C:\TS Existed")
+            Me.List1.Items.Add(mRootPath & "TS Existed")
         End If
-        If Dir("c:\TS\Data", FileAttribute.Directory) = "" Then
-            MkDir("c:\TS\Data")
-            Me.List1.Items.Add("Created c:\TS\Data")
+        If Dir(mRootPath & "TS\Data", FileAttribute.Directory) = "" Then
+            MkDir(mRootPath & "TS\Data")
+            Me.List1.Items.Add("Created " & mRootPath & "TS\Data")
         Else
-            Me.List1.Items.Add("C:\TS\Data Existed")
+            Me.List1.Items.Add(mRootPath & "TS\Data Existed")
         End If
         Dim adm As String
         Dim LocFolder As String
@@ -257,15 +257,17 @@ Public Class fSummaryQUARETRA9
             If InStr(fname, "QUARETRA9E") Then AddToList("QUARETRA", "QUARETRA9E")
             If InStr(fname, "QUARETRA9B") Then AddToList("QUARETRA", "QUARETRA9B")
             If InStr(fname, "QUARETRA9C") Then AddToList("QUARETRA", "QUARETRA9C")
+            If InStr(fname, "QUARETRA9D") Then AddToList("QUARETRA", "QUARETRA9D")
+            If InStr(fname, "QUARETRA12") Then AddToList("QUARETRA", "QUARETRA12")
             Dim fp As Integer = InStrRev(fname, "\")
             If fp > 0 Then
                 LocFolder = Mid(fname, 1, fp)
                 'check folder and files, then create the year, province, DM, LM, village and link folders
-                If Dir(LocFolder & "video\front\" & curLink, FileAttribute.Directory) <> "" Then
+                If Dir(LocFolder & "Video\Front\" & curLink, FileAttribute.Directory) <> "" Then
                     ' Folders are created only when the link has at least one matching jpg, so
                     ' links without images leave no empty archive folders.
-                    If Dir(LocFolder & "video\front\" & curLink & "\" & curLink & "*.jpg", FileAttribute.Normal) <> "" Then
-                        adm = "c:\TS\Data\" & curYear
+                    If Dir(LocFolder & "Video\Front\" & curLink & "\" & curLink & "*.jpg", FileAttribute.Normal) <> "" Then
+                        adm = mRootPath & "TS\Data\" & curYear
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -273,7 +275,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo"
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo"
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -281,7 +283,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM
                         ' MkDir makes one level at a time, so each level is created after its
                         ' parent.
                         If Dir(adm, FileAttribute.Directory) = "" Then
@@ -291,7 +293,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -299,7 +301,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -307,7 +309,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage & "\" & curLink
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage & "\" & curLink
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -315,7 +317,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage & "\" & curLink & "\Video"
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage & "\" & curLink & "\Video"
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -323,7 +325,7 @@ Public Class fSummaryQUARETRA9
                             Me.List1.Items.Add(adm & " Existed")
                         End If
                         '
-                        adm = "c:\TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage & "\" & curLink & "\Video\Front"
+                        adm = mRootPath & "TS\Data\" & curYear & "\" & "Limpopo" & "\" & curDM & "\" & curLM & "\" & curVillage & "\" & curLink & "\Video\Front"
                         If Dir(adm, FileAttribute.Directory) = "" Then
                             MkDir(adm)
                             Me.List1.Items.Add("Created " & adm)
@@ -337,9 +339,9 @@ Public Class fSummaryQUARETRA9
                         Dim fPaste As String
                         ' Dir keeps a single search state, so no other Dir call with a pattern may
                         ' run inside this loop, or Dir() would continue the wrong search.
-                        fname2 = Dir(LocFolder & "video\front\" & curLink & "\" & curLink & "*.jpg", FileAttribute.Normal)
+                        fname2 = Dir(LocFolder & "Video\Front\" & curLink & "\" & curLink & "*.jpg", FileAttribute.Normal)
                         Do While fname2 <> ""
-                            fCopy = LocFolder & "video\front\" & curLink & "\" & fname2
+                            fCopy = LocFolder & "Video\Front\" & curLink & "\" & fname2
                             fPaste = adm & "\" & fname2
                             If System.IO.File.Exists(fCopy) Then
                                 ' Images already present are left alone, so re-running the build
@@ -458,6 +460,9 @@ Public Class fSummaryQUARETRA9
                         sline = Trim(Replace(sline, "endkm=", ""))
                         c_EndKM = Val(sline)
                     End If
+                    ' fQUARETRA9B, 9D and 9E write the same lengths as "Start km=" and "End km=".
+                    If Mid(sline, 1, 9) = "Start km=" Then c_StartKM = Val(Mid(sline, 10))
+                    If Mid(sline, 1, 7) = "End km=" Then c_EndKM = Val(Mid(sline, 8))
                     ' Unlike in butBuildDatabase, spaces are kept here, so the key has to carry
                     ' its space.
                     If InStr(sline, "Local Municipality=") Then
@@ -510,6 +515,9 @@ Public Class fSummaryQUARETRA9
             If InStr(fname, "QUARETRA9C") Then TMHLM = 1
             If InStr(fname, "QUARETRA09") Then TMHLM = 1
             If InStr(fname, "QUARETRA8E") Then TMHLM = 2
+            ' The markers the survey forms write into their file names.
+            If InStr(fname, "#QUARETRA9B#") Or InStr(fname, "#QUARETRA9D#") Or InStr(fname, "#QUARETRA9E#") Then TMHLM = 1
+            If InStr(fname, "#QUARETRA12#") Then TMHLM = 2
             If TMHLM = 0 Then
                 ' The length is Abs(end - start), so a link driven in the reverse direction still
                 ' adds a positive length. For example, startkm=12.5 and endkm=4.0 add 8.5.
