@@ -1,5 +1,7 @@
 Imports System.IO
+Imports System.IO.Ports
 Imports System.Drawing.Imaging
+Imports AForge.Video.DirectShow
 
 Public Class fMain
     ''' <summary>
@@ -20,6 +22,11 @@ Public Class fMain
     Public fQUARETRA9D_Loaded As Boolean = False
     Public fQUARETRA9E_Loaded As Boolean = False
     Public fMainGUI_Loaded As Boolean = False
+    Dim GPSPort As SerialPort
+    ''' <summary>
+    ''' What the GPS sent after its last complete line; Timer1 adds to it and reads whole lines.
+    ''' </summary>
+    Dim sGPSBuffer As String = ""
 
     Private Sub fMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         tDataDirectoryData.Text = Application.StartupPath & "\data\" & Format(Now, "yyyy-MM-dd")
@@ -74,6 +81,89 @@ Public Class fMain
 
     Private Sub butSummary9_Click(sender As Object, e As EventArgs) Handles butSummary9.Click
         fSummaryQUARETRA9.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the port typed in tGPSPort (e.g. COM3, or /dev/ttyUSB0 on Linux); Timer1 then reads it on
+    ''' this thread, since Mono raises no DataReceived.
+    ''' </summary>
+    Private Sub butGPS_Click(sender As Object, e As EventArgs) Handles butGPS.Click
+        If GPSPort IsNot Nothing Then GPSPort.Close()
+        Try
+            GPSPort = New SerialPort(Trim(tGPSPort.Text), 4800)
+            GPSPort.Open()
+        Catch ex As Exception
+            GPSPort = Nothing
+            bUseGPS = False
+            MsgBox("GPS Port " & tGPSPort.Text & " could not be opened: " & ex.Message)
+            Exit Sub
+        End Try
+        sGPSBuffer = ""
+        bUseGPS = True
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If GPSPort Is Nothing Then Exit Sub
+        sGPSBuffer = sGPSBuffer & GPSPort.ReadExisting()
+        Dim n As Integer = InStrRev(sGPSBuffer, vbLf)
+        If n = 0 Then Exit Sub
+        For Each sLine As String In Split(Mid(sGPSBuffer, 1, n - 1), vbLf)
+            ReadGGA(Trim(Replace(sLine, vbCr, "")))
+        Next
+        sGPSBuffer = Mid(sGPSBuffer, n + 1)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the GPS labels from a $GPGGA/$GNGGA sentence; other lines are passed over. Example:
+    ''' "$GPGGA,123519.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,*4A" gives llat -23.9000000,
+    ''' llon 29.4500000, lelev 1250.0, ltyd 123519.00 and a green "Fix". With fix quality 0 only
+    ''' lgpsfix changes to a red "No Fix": the last good position stays for the forms.
+    ''' </summary>
+    Private Sub ReadGGA(ByVal sLine As String)
+        Dim f() As String = Split(sLine, ",")
+        If f.Length < 10 Then Exit Sub
+        If f(0) <> "$GPGGA" And f(0) <> "$GNGGA" Then Exit Sub
+        If Val(f(6)) = 0 Or f(2) = "" Or f(4) = "" Then
+            lgpsfix.Text = "No Fix"
+            lgpsfix.BackColor = Color.Red
+            Exit Sub
+        End If
+        ' ddmm.mmmm and dddmm.mmmm: whole degrees, then minutes.
+        Dim dLat As Double = Int(Val(f(2)) / 100) + (Val(f(2)) - Int(Val(f(2)) / 100) * 100) / 60
+        Dim dLon As Double = Int(Val(f(4)) / 100) + (Val(f(4)) - Int(Val(f(4)) / 100) * 100) / 60
+        If f(3) = "S" Then dLat = -dLat
+        If f(5) = "W" Then dLon = -dLon
+        llat.Text = dLat.ToString("0.0000000", Globalization.CultureInfo.InvariantCulture)
+        llon.Text = dLon.ToString("0.0000000", Globalization.CultureInfo.InvariantCulture)
+        lelev.Text = Val(f(9)).ToString("0.0", Globalization.CultureInfo.InvariantCulture)
+        ltyd.Text = f(1)
+        lgpsfix.Text = "Fix"
+        lgpsfix.BackColor = Color.Green
+    End Sub
+
+    ''' <summary>
+    ''' Starts the first video input device in VideoSourcePlayer1 and the JPEG settings TakePhoto
+    ''' saves with. Survey forms copy bUseCamera when they are created, so this comes first.
+    ''' </summary>
+    Private Sub cbCamera_CheckedChanged(sender As Object, e As EventArgs) Handles cbCamera.CheckedChanged
+        If Not cbCamera.Checked Then
+            VideoSourcePlayer1.Stop()
+            bUseCamera = False
+            Exit Sub
+        End If
+        Dim videoDevices As New FilterInfoCollection(FilterCategory.VideoInputDevice)
+        If videoDevices.Count = 0 Then
+            MsgBox("No camera found")
+            cbCamera.Checked = False
+            Exit Sub
+        End If
+        VideoSourcePlayer1.VideoSource = New VideoCaptureDevice(videoDevices(0).MonikerString)
+        VideoSourcePlayer1.Start()
+        jpgEncoder = ImageCodecInfo.GetImageEncoders().First(Function(c) c.FormatID = ImageFormat.Jpeg.Guid)
+        myEncoderParameters = New EncoderParameters(1)
+        myEncoderParameters.Param(0) = New EncoderParameter(Encoder.Quality, 90L)
+        bUseCamera = True
     End Sub
 
     Private Sub cbDebug_CheckedChanged(sender As Object, e As EventArgs) Handles cbDebug.CheckedChanged
