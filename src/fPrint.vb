@@ -34,7 +34,7 @@ Public Class fPrint
         svid = Trim(slink)
         sDir1 = Trim(slink) & "_0000.000"
         sDir2 = Trim(slink) & "_0000.001"
-        pname1 = Application.StartupPath & "\data\Video\Front\" & svid & "\" & sDir1 & ".jpg"
+        pname1 = Replace(fMain.tDataDirectoryData.Text & "\Video\Front\" & svid & "\" & sDir1 & ".jpg", "\", IO.Path.DirectorySeparatorChar)
         If IO.File.Exists(pname1) = True Then
             Label1.Text = pname1
             Pic001.Image = Image.FromFile(pname1)
@@ -42,7 +42,7 @@ Public Class fPrint
             Label1.Text = pname1
             Pic001.Image = Nothing
         End If
-        pname2 = Application.StartupPath & "\data\Video\Front\" & svid & "\" & sDir2 & ".jpg"
+        pname2 = Replace(fMain.tDataDirectoryData.Text & "\Video\Front\" & svid & "\" & sDir2 & ".jpg", "\", IO.Path.DirectorySeparatorChar)
         If IO.File.Exists(pname2) = True Then
             Label2.Text = pname2
             Pic002.Image = Image.FromFile(pname2)
@@ -326,11 +326,13 @@ Public Class fPrint
             v = 1
             sText = fQUARETRA12.LabRQ.Text
             g2.DrawString(sText, LFont12.Font, Brushes.Black, x1, ptr.Y + v * s)
-            ' This row has no "/" case. An out-of-range value falls back to 0 and crosses the
-            ' first box.
-            nlinksection = Val(fQUARETRA12.RidingQuality)
+            If Trim(fQUARETRA12.RidingQuality) = "/" Then
+                nlinksection = -1
+            Else
+                nlinksection = Val(fQUARETRA12.RidingQuality)
+            End If
             If nlinksection < 0 Or nlinksection > 4 Then
-                nlinksection = 0
+                nlinksection = -2
             End If
             blockArray(0) = "VERY GOOD(>100KMH)"
             blockArray(1) = "GOOD(100KMH)"
@@ -515,9 +517,10 @@ Public Class fPrint
         ' link "A_1", start 2.5 and end 3 the name is "A#1#QUARETRA12#2.500#3.000_PRN".
         slnk = Replace(slnk, "_", "#")
         sLabel = Trim(slnk) & "#QUARETRA12" & "#" & Format(Val(fQUARETRA12.tstartkm.Text), "#0.000") & "#" + Format(Val(fQUARETRA12.tendkm.Text), "#0.000") & "_PRN"
-        ' The reports folder must already exist, because Image.Save does not create it.
-        PictureBox1.Image.Save(Application.StartupPath & "\reports\" & sLabel & ".jpg", Imaging.ImageFormat.Jpeg)
-        PictureBox1.Image.Save(Application.StartupPath & "\reports\" & sLabel & ".bmp", Imaging.ImageFormat.Bmp)
+        ' Image.Save does not create the reports folder.
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "reports"))
+        PictureBox1.Image.Save(IO.Path.Combine(Application.StartupPath, "reports", sLabel & ".jpg"), Imaging.ImageFormat.Jpeg)
+        PictureBox1.Image.Save(IO.Path.Combine(Application.StartupPath, "reports", sLabel & ".bmp"), Imaging.ImageFormat.Bmp)
         ' Tab 1 is still selected, so this redraws page 2 after the capture.
         ButRefresh_Click(sender, e)
 

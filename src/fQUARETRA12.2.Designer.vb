@@ -2157,7 +2157,6 @@ Partial Class fQUARETRA12
         Me.ButPrint.TabIndex = 376
         Me.ButPrint.Text = "PRINT"
         Me.ButPrint.UseVisualStyleBackColor = False
-        Me.ButPrint.Visible = False
         '
         'wvgi
         '

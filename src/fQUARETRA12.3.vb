@@ -6,9 +6,9 @@ Partial Public Class fQUARETRA12
         ' counts as no link.
         If tLink.Text = "" Or Mid(tLink.Text, 1, 12) = "Not Selected" Then MsgBox("Please select a Link") : Exit Sub
 
-        ' The end km written to the report and to the status list is the measured distance, not
-        ' what the inspector typed.
-        tendkm.Text = ltotalafstand.Text
+        ' With GPS, the end km written to the report and to the status list is the measured
+        ' distance, not what the inspector typed.
+        If bUseGPS Then tendkm.Text = ltotalafstand.Text
 
         ietsfalse = False
         oSaveStatus = 1
@@ -326,9 +326,9 @@ Partial Public Class fQUARETRA12
                         ' Blank lines are dropped from the rewritten file.
                         If Trim(cline) = "" Then Continue Do
                         splitline = Split(sansSpace(cline), ",")
-                        ' Each non-blank line must have at least four comma fields. The trimmed
-                        ' file fields are compared with the untrimmed text box values.
-                        If Trim(splitline(0)) = tDistrict.Text And Trim(splitline(1)) = tLM.Text And Trim(splitline(2)) = tVillageName.Text And Trim(splitline(3)) = tLink.Text Then
+                        ' Each non-blank line must have at least four comma fields. Both sides
+                        ' are compared without spaces.
+                        If Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
                             ' If several lines match this link, all of them are dropped and only
                             ' the last is kept in lfoundline, so duplicates collapse into one
                             ' rewritten line.
@@ -340,7 +340,7 @@ Partial Public Class fQUARETRA12
                     If lfound = True Then
                         splitline = Split(sansSpace(lfoundline), ",")
                         ' dm , lm , dorp , link , Quaretra, from, to , status , datum
-                        cline = tDistrict.Text + "," + tLM.Text + "," + tVillageName.Text + "," + tLink.Text + "," + "QUARETRA12" + "," + tstartkm.Text + "," + tendkm.Text + "," + "NEW-" + mStatus + "," + ldate.Text + "," + splitline(4) + "," + splitline(5) + "," + splitline(6) + "," + splitline(7)
+                        cline = tDistrict.Text + "," + tLM.Text + "," + tVillageName.Text + "," + tLink.Text + "," + "QUARETRA12" + "," + tstartkm.Text + "," + tendkm.Text + "," + "NEW-" + mStatus + "," + ldate.Text + "," + splitline(9) + "," + splitline(10) + "," + splitline(11) + "," + splitline(12)
                         ' The updated line is written after all the other lines, so this link
                         ' moves to the end of the file.
                         writerA.WriteLine(cline)
@@ -377,7 +377,7 @@ Partial Public Class fQUARETRA12
                             ' each one needs at least four comma fields.
                             splitline = Split(sansSpace(cline), ",")
                             ' dm , lm , dorp , link , Quaretra, from, to , status , datum
-                            If Trim(splitline(0)) = tDistrict.Text And Trim(splitline(1)) = tLM.Text And Trim(splitline(2)) = tVillageName.Text And Trim(splitline(3)) = tLink.Text Then
+                            If Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
                                 lfound = True
                             Else
                                 writerA.WriteLine(cline)

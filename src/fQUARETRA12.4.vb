@@ -403,8 +403,8 @@ Partial Public Class fQUARETRA12
         Dim tline As String
         tline = tLink.Text
         tline = Replace(tline, "_", "#")
-        ' Writes to the QUARETRA9E inventory file, not the QUARETRA12 file used by loginvitem_Click.
-        fn = Trim(tline) & "#" & "QUARETRA9E" & "#" & "_" & "INVENTORY.txt"
+        ' Writes to the same QUARETRA12 inventory file as loginvitem_Click.
+        fn = Trim(tline) & "#" & "QUARETRA12" & "#" & "_" & "INVENTORY.txt"
 
         fn = fMain.tDataDirectoryData.Text & "\" & fn
 

@@ -23,6 +23,8 @@ Partial Public Class fQUARETRA12
         End If
 
         dirstr = dirstr & "\"
+        ' Image.Save takes the path as it is, so it is built with the platform's separator.
+        dirstr = Replace(dirstr, "\", IO.Path.DirectorySeparatorChar)
 
 
         ' With no survey running there is no distance yet, so names start from 0.

@@ -246,6 +246,7 @@ Partial Public Class fQUARETRA12
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        bUseGPS = fMain.bUseGPS
         ' The timer stays on only when GPS is in use or debug mode supplies fake distance.
         If Not fMain.bUseGPS Then
             If Not fMain.bbDebug Then Timer1.Enabled = False
