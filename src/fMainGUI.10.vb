@@ -114,6 +114,7 @@ Partial Public Class fMainGUI
 
 
 
+        If Me.Modal Then Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
     Private Sub ListVillages_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListVillages.SelectedIndexChanged

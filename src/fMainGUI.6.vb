@@ -363,6 +363,8 @@ L2:
             If fMain.QUARETRA9or12 = "QUARETRA19" Then
                 fQUARETRA19.bCancel = False : fQUARETRA19.Show()
             End If
+            ' Under Mono, Hide alone ends ShowDialog but leaves the calling forms disabled.
+            If Me.Modal Then Me.DialogResult = DialogResult.OK
             Me.Hide()
         End If
     End Sub

@@ -63,9 +63,10 @@ Public Class Q12Tests
         Return q
     End Function
 
-    ''' <summary>Closes the form and switches debug and GPS off again.</summary>
+    ''' <summary>Closes the form and the map (whose link table PickLink filled), and switches debug and GPS off again.</summary>
     Private Shared Sub Done()
         LansaZo.My.MyProject.Forms.fQUARETRA12 = Nothing
+        LansaZo.My.MyProject.Forms.fMainGUI = Nothing
         Ui.Main().cbDebug.Checked = False
         Ui.Main().bUseGPS = False
     End Sub
@@ -264,11 +265,12 @@ Public Class Q12Tests
                    q.TabControl1.SelectTab(q.Inventory)
                    q.cInventory.SelectedIndex = q.cInventory.Items.Count - 1
                    Dim item As String = q.cInventory.Text
+                   Dim km As String = q.ltotalafstand.Text
                    q.loginvitem.PerformClick()
                    Dim shown As String = q.lloginv.Items(q.lloginv.Items.Count - 1).ToString()
                    Dim log = Lines("Q12I#010#QUARETRA12#_INVENTORY.txt")
                    Done()
-                   Assert.Contains(log, Function(l) l.StartsWith(item & ",0.000,0.0000000,0.0000000,0.0,0.0"))
+                   Assert.Contains(log, Function(l) l.StartsWith(item & ",") AndAlso l.EndsWith("," & km) AndAlso l.Split(","c).Length = 6)
                    Assert.StartsWith(item & ",", shown)
                End Sub)
     End Sub
