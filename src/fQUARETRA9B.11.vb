@@ -168,7 +168,7 @@ Partial Public Class fQUARETRA9B
                     .WriteLine("Aggregate Loss (Extent)=" & Format(dbuttonExtent(5), "0"))
                     .WriteLine("Bleeding/Flushing (Degree)=" & Format(Val(LF7d.Text), "0"))
                     .WriteLine("Bleeding/Flushing (Extent)=" & Format(dbuttonExtent(7), "0"))
-                    .WriteLine("Surfacing Deformation/Shoving (Degree)=" & Format(Val(LF7ade.Text), "0"))
+                    .WriteLine("Surfacing Deformation/Shoving (Degree)=" & Format(Val(LF7ad.Text), "0"))
                     .WriteLine("Surfacing Deformation/Shoving (Extent)=" & Format(dbuttonExtent(71), "0"))
 
                     .WriteLine("##### Engineering Assessment : Structural #####")
@@ -374,7 +374,7 @@ Partial Public Class fQUARETRA9B
 
                     ' A matching line is held back and written again at the end. With several
                     ' matches only the last is kept, so they collapse into one line.
-                    If Trim(sDataa(0)) = tDistrict.Text And Trim(sDataa(1)) = tLM.Text And Trim(sDataa(2)) = tVillageName.Text And Trim(sDataa(3)) = tLink.Text Then
+                    If Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
                         bEvent = True
                         bNewstyle = True
                         sDataOld = sLine
@@ -387,10 +387,10 @@ Partial Public Class fQUARETRA9B
                 If bEvent = True Then
 
                     sDataa = Split(sansSpace(sDataOld), ",")
-                    ' The rebuilt line keeps the old line's fifth to eighth fields at its end, so
-                    ' the old line needs at least eight. The status gets a "NEW-" prefix, e.g.
-                    ' "NEW-PART".
-                    sLine = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & "," & "QUARETRA9B" & "," & tStartkm.Text & "," & tEndkm.Text & "," & "NEW-" & sStatus & "," & lDate.Text & "," & sDataa(4) & "," & sDataa(5) & "," & sDataa(6) & "," & sDataa(7)
+                    ' The rebuilt line keeps the old line's coordinates (sLat, sLon, eLat, eLon)
+                    ' at its end, so the old line needs all thirteen fields. The status gets a
+                    ' "NEW-" prefix, e.g. "NEW-PART".
+                    sLine = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & "," & "QUARETRA9B" & "," & tStartkm.Text & "," & tEndkm.Text & "," & "NEW-" & sStatus & "," & lDate.Text & "," & sDataa(9) & "," & sDataa(10) & "," & sDataa(11) & "," & sDataa(12)
                     oWrite.WriteLine(sLine)
 
                 End If
@@ -432,7 +432,7 @@ Partial Public Class fQUARETRA9B
                         ' fields.
                         sDataa = Split(sansSpace(sLine), ",")
 
-                        If Trim(sDataa(0)) = tDistrict.Text And Trim(sDataa(1)) = tLM.Text And Trim(sDataa(2)) = tVillageName.Text And Trim(sDataa(3)) = tLink.Text Then
+                        If Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
                             bEvent = True
                         Else
                             oWrite.WriteLine(sLine)
