@@ -64,7 +64,7 @@ Partial Public Class fMainGUI
                 labGPSLon.Text = fQUARETRA9E.llon.Text
                 labGPSLat.Text = fQUARETRA9E.llat.Text
             End If
-            If fMain.QUARETRA9or12 = "QUARETRA19" Then
+            If fMain.QUARETRA9or12 = "QUARETRA19" Or fMain.QUARETRA9or12 = "TMHBP" Or fMain.QUARETRA9or12 = "QUARETRA12" Then
                 labGPSLon.Text = fMain.llon.Text
                 labGPSLat.Text = fMain.llat.Text
             End If
@@ -111,10 +111,25 @@ Partial Public Class fMainGUI
             fQUARETRA19.bCancel = True
             fQUARETRA19.Show()
         End If
+        ' fBlock and fQUARETRA12 open the map modally and wait for their own flag.
+        If fMain.QUARETRA9or12 = "TMHBP" Then fBlock.bCancel = True
+        If fMain.QUARETRA9or12 = "QUARETRA12" Then fQUARETRA12.bCancel = True
 
 
 
         Me.Hide()
+    End Sub
+    ''' <summary>
+    ''' fBlock and fQUARETRA12 open the map with ShowDialog, and LOAD and CANCEL end it with Hide. Mono
+    ''' enables the forms that ShowDialog disabled again only when the dialog closes, so that is done
+    ''' here once the modal map is hidden.
+    ''' </summary>
+    Private Sub fMainGUI_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Not Visible And Modal Then
+            For Each f As Form In Application.OpenForms
+                f.Enabled = True
+            Next
+        End If
     End Sub
     Private Sub ListVillages_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListVillages.SelectedIndexChanged
         Dim s As String

@@ -12,7 +12,7 @@ Imports System.Data.SqlClient
 Partial Public Class fMainGUI
     Inherits System.Windows.Forms.Form
 
-    Public Sub ReadData(ByVal sshapefile As String, ByVal berr As Boolean)
+    Public Sub ReadData(ByVal sshapefile As String, ByRef berr As Boolean)
         #Region "Locals"
         Dim v As New ArcViewShapeFileDLL.ShapeFiles
         Dim percent As Double
@@ -355,7 +355,7 @@ L2:
                 fQUARETRA9B.bCancel = False : fQUARETRA9B.Show()
             End If
             If fMain.QUARETRA9or12 = "QUARETRA9D" Then
-                fBlock.bCancel = False : fQUARETRA9D.Show()
+                fQUARETRA9D.bCancel = False : fQUARETRA9D.Show()
             End If
             If fMain.QUARETRA9or12 = "QUARETRA9E" Then
                 fQUARETRA9E.bCancel = False : fQUARETRA9E.Show()
@@ -380,7 +380,7 @@ L2:
     ''' Call this before ReadData, because it resets nLinks to 0 and fills ListPlaces, which
     ''' ReadData looks up.
     ''' </summary>
-    Public Sub ReadDataPlaces(ByVal sshapefile As String, ByVal berr As Boolean)
+    Public Sub ReadDataPlaces(ByVal sshapefile As String, ByRef berr As Boolean)
         Dim v As New ArcViewShapeFileDLL.ShapeFiles
         Dim herelinkname As Boolean = False, nherelinkname As Integer = 1
         Dim sLink, stemp As String, stemp0, sData As String, percent As Double

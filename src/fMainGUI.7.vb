@@ -11,7 +11,7 @@ Partial Public Class fMainGUI
 
 #End Region
 
-    Public Sub ReadDataNRoads(ByVal sshapefile As String, ByVal berr As Boolean)
+    Public Sub ReadDataNRoads(ByVal sshapefile As String, ByRef berr As Boolean)
         Dim i As Integer
         Dim j As Integer
         Dim shp As New ArcViewShapeFileDLL.ShapeFiles
@@ -85,7 +85,7 @@ Partial Public Class fMainGUI
         Application.DoEvents()
     End Sub
 
-    Public Sub ReadDataRAL(ByVal sshapefile As String, ByVal berr As Boolean)
+    Public Sub ReadDataRAL(ByVal sshapefile As String, ByRef berr As Boolean)
         Dim i As Integer
         Dim j As Integer
         Dim shp As New ArcViewShapeFileDLL.ShapeFiles
@@ -207,7 +207,7 @@ Partial Public Class fMainGUI
         Application.DoEvents()
     End Sub
 
-    Public Sub ReadDataLM(ByVal sshapefile As String, ByVal berr As Boolean)
+    Public Sub ReadDataLM(ByVal sshapefile As String, ByRef berr As Boolean)
         Dim i As Integer
         Dim j As Integer
         Dim shp As New ArcViewShapeFileDLL.ShapeFiles

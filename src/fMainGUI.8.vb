@@ -282,6 +282,7 @@ Partial Public Class fMainGUI
             Me.Cursor = Cursors.Hand
             ListLinks.Visible = True
             tListLinks.Visible = True
+            If fMain.labQUARETRAType.Text = "QUARETRA19" Then ListBMSLinks.Visible = True : tListBMSLinks.Visible = True
         End If
     End Sub
 
