@@ -120,18 +120,6 @@ Partial Public Class fMainGUI
         If Me.Modal Then Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
-    ''' <summary>
-    ''' fBlock and fQUARETRA12 open the map with ShowDialog, and LOAD and CANCEL end it with Hide. Mono
-    ''' enables the forms that ShowDialog disabled again only when the dialog closes, so that is done
-    ''' here once the modal map is hidden.
-    ''' </summary>
-    Private Sub fMainGUI_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
-        If Not Visible And Modal Then
-            For Each f As Form In Application.OpenForms
-                f.Enabled = True
-            Next
-        End If
-    End Sub
     Private Sub ListVillages_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListVillages.SelectedIndexChanged
         Dim s As String
         s = ListVillages.Text
