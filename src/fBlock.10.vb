@@ -198,9 +198,9 @@ Partial Public Class fBlock
 
                     ' Every row with the same district, municipality, village and link is
                     ' dropped. If there are several, only the last one's trailing fields are
-                    ' kept, so duplicates collapse into one row. The text boxes are compared
-                    ' as they stand, without trimming.
-                    If Trim(v11(0)) = tDistrict.Text And Trim(v11(1)) = tLM.Text And Trim(v11(2)) = tVillageName.Text And Trim(v11(3)) = tLink.Text Then
+                    ' kept, so duplicates collapse into one row. Both sides are compared
+                    ' without spaces.
+                    If Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text) Then
                         ' this is the entry we need to replace
                         vFound = True : vNeedToAdd = True : vreadline = v7
                     Else
@@ -214,10 +214,10 @@ Partial Public Class fBlock
                 Dim v12() As String
                 v12 = Split(sansSpace(vreadline), ",")
 
-                ' The matched row must split into at least eight comma fields. Its fields 4 to
-                ' 7 are carried to the end of the new row, after the status "NEW-" plus the
-                ' code (for example "NEW-PART") and the date.
-                v7 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & "," & "TMHBP" & "," & tStartkm.Text & "," & tEndkm.Text & "," & "NEW-" & scode & "," & lDate.Text & "," & v12(4) & "," & v12(5) & "," & v12(6) & "," & v12(7)
+                ' The matched row must split into at least thirteen comma fields. Its fields 9
+                ' to 12 (sLat, sLon, eLat, eLon) are carried to the end of the new row, after
+                ' the status "NEW-" plus the code (for example "NEW-PART") and the date.
+                v7 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & "," & "TMHBP" & "," & tStartkm.Text & "," & tEndkm.Text & "," & "NEW-" & scode & "," & lDate.Text & "," & v12(9) & "," & v12(10) & "," & v12(11) & "," & v12(12)
                 sw.WriteLine(v7)
             End If
             sr.Close()
@@ -251,8 +251,8 @@ Partial Public Class fBlock
                     v11 = Split(sansSpace(v7), ",")
                     ' Every line here, the header included, must split into at least four
                     ' comma fields. The header row is kept unless its first four fields equal
-                    ' the current district, municipality, village and link.
-                    If Trim(v11(0)) = tDistrict.Text And Trim(v11(1)) = tLM.Text And Trim(v11(2)) = tVillageName.Text And Trim(v11(3)) = tLink.Text Then
+                    ' the current district, municipality, village and link, spaces stripped.
+                    If Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text) Then
                         ' this is the entry we need to replace
                         vFound = True
                     Else
@@ -561,6 +561,30 @@ Partial Public Class fBlock
 
     End Sub
 
+
+    Private Sub loginvitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loginvitem.Click
+        Dim fn, capsfn As String
+
+        Dim tline As String
+        tline = tLink.Text
+        ' Underscores in the link name become '#', so the only '_' left marks the suffix. For
+        ' example, "R12_A" gives "R12#A#TMHBP#_INVENTORY.txt".
+        tline = Replace(tline, "_", "#")
+        fn = Trim(tline) & "#" & "TMHBP" & "#" & "_" & "INVENTORY.txt"
+
+        fn = fMain.tDataDirectoryData.Text & "\" & fn
+        ' capsfn collapses doubled backslashes for the list display only. The file itself is
+        ' opened with fn.
+        capsfn = Replace(fn, "\\", "\")
+
+        Using objWriter As New System.IO.StreamWriter(fn, True)
+
+            objWriter.WriteLine(cInventory.Text & "," & Format(gtime, "#0.000") & "," & Format(lat, "#0.0000000") & "," & Format(lon, "#0.0000000") & "," & Format(elev, "#0.0") & "," & ltotalafstand.Text)
+            lloginv.Items.Add(cInventory.Text & "," & Format(gtime, "#0.000") & "," & Format(lat, "#0.0000000") & "," & Format(lon, "#0.0000000") & "," & Format(elev, "#0.0") & "," & ltotalafstand.Text & " ----> " & capsfn)
+
+
+        End Using
+    End Sub
 
     ''' <summary>
     ''' Appends one "Distance" line to the link's inventory file, with time, position, elevation

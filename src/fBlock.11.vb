@@ -75,11 +75,10 @@ Partial Public Class fBlock
             OneLine = sSplit(objReader.ReadLine()) 'Ldate
             lDate.Text = OneLine
 
-            ' These three values are skipped but must still be read to keep the following lines
-            ' aligned.
+            ' These two lines (Time= and the section header) are skipped but must still be read
+            ' to keep the following lines aligned.
             OneLine = sSplit(objReader.ReadLine()) 'Lroadcodeproad
             OneLine = sSplit(objReader.ReadLine()) 'Cstartdistproad
-            OneLine = sSplit(objReader.ReadLine()) 'Cenddistproad
 
             OneLine = sSplit(objReader.ReadLine()) 'Cfromlink
             tLink.Text = OneLine
@@ -378,6 +377,7 @@ Partial Public Class fBlock
         ' MkDir creates only the last folder, so the video\front folder must already exist.
         If Dir(photo_path, vbDirectory) = "" Then MkDir(photo_path)
         photo_path = photo_path & "\"
+        photo_path = Replace(photo_path, "\", IO.Path.DirectorySeparatorChar)
 
         If ltotalafstand.Text = "Survey Not Started" Then
             pknum = 0
@@ -408,7 +408,45 @@ Partial Public Class fBlock
     End Sub
 
     Private Sub ButPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButPhoto.Click
+        ' The folder and file name come from the link text, so a link must be chosen first.
+        If tLink.Text = "" Or Mid(tLink.Text, 1, 12) = "Not Selected" Then
+            MsgBox("Please select a Link")
+            Exit Sub
+        End If
 
+
+        If bUseCamera Then
+            TakePhoto()
+        End If
+    End Sub
+
+    Private Sub buttonsurveystarted_Click(sender As System.Object, e As System.EventArgs) Handles buttonsurveystarted.Click
+        nlarge = 0
+        ' The inventory file name is built from tLink, so a survey cannot start without a selected
+        ' link.
+        If tLink.Text = "Not Selected" Then
+            MsgBox("Reselect A Link", MsgBoxStyle.Critical)
+        ElseIf tLink.Text = "" Then
+            MsgBox("Reselect A Link", MsgBoxStyle.Critical)
+        Else
+            ' While a survey runs, exit and link stepping are disabled, so the link and the file
+            ' name stay fixed.
+            butExit.Enabled = False
+            loginvitem.Enabled = True
+            bsurveystarted = True
+            buttonsurveystarted.BackColor = Color.Red
+            buttonsurveystarted.Enabled = False
+            ButPrevLink.Visible = False
+            ButNextLink.Visible = False
+            ' Distance and station counters restart at zero for each survey.
+            totaldistance = 0
+            bfirstcoordinate = True
+            afstand = 0
+            nstation = 0
+            nstation10 = 0
+            ltotalafstand.Text = Format(totaldistance / 1000 + Val(tStartkm.Text), "#0.000")
+
+        End If
     End Sub
 
     ''' <summary>
@@ -453,10 +491,10 @@ Partial Public Class fBlock
                     Dim filename As String
                     Dim str As String = tLink.Text
                     str = Replace(str, "_", "#")
-                    ' For example, link "R_12" from 0 to 1.25 gives
-                    ' "R#12#TMHBP#0.000#1.250#INVENTORY.txt". The "#INVENTORY" suffix is what the
-                    ' reload search skips.
-                    filename = Trim(str) & "#TMHBP#" & Format(Val(tStartkm.Text), "#0.000") & "#" & Format(Val(tEndkm.Text), "#0.000") & "#INVENTORY.txt"
+                    ' For example, link "R_12" gives "R#12#TMHBP#_INVENTORY.txt", the file
+                    ' LogDistance and Survey Ended use. The "INVENTORY" suffix is what the reload
+                    ' search skips.
+                    filename = Trim(str) & "#TMHBP#_" & "INVENTORY.txt"
                     filename = fMain.tDataDirectoryData.Text & "\" & filename
 
                     ' The file is opened for appending, so a restarted survey adds to the same

@@ -340,6 +340,7 @@ Partial Public Class fBlock
 
         ' fMain.cInventory must hold at least one item, since Items(0) fails on an empty list.
         cInventory.Text = cInventory.Items(0)
+        bUseGPS = fMain.bUseGPS
 
         If bUseCamera Then
             ButPhoto.Visible = True

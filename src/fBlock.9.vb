@@ -281,8 +281,15 @@ Partial Public Class fBlock
             enddescgekies = True
         End If
 
-        ' roadgekies and roadtypegekies are not recomputed here. They keep whatever value was set
-        ' before this method runs. A false roadgekies raises the flag but adds no entry.
+        If troadtype.Text = "" Then
+            roadtypegekies = False
+            ietsfalse = True
+        Else
+            roadtypegekies = True
+        End If
+
+        ' roadgekies is not recomputed here. It keeps whatever value was set before this method
+        ' runs. A false roadgekies raises the flag but adds no entry.
         If roadgekies = False Then ietsfalse = True
         If startgekies = False Then
             ietsfalse = True
