@@ -26,6 +26,7 @@ Partial Public Class fBlock
                 bsurveystarted = False
                 buttonsurveystarted.BackColor = Color.LightGreen
                 buttonsurveystarted.Enabled = True
+                ButPrevLink.Visible = True : ButNextLink.Visible = True
                 lloginv.Items.Clear()
                 troadtype.Text = ""
                 tregion.Text = ""

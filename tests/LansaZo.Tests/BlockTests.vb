@@ -210,6 +210,10 @@ Public Class BlockTests
                        Assert.Contains(log, Function(l) l.StartsWith("Distance,101500.000,-24.9998200,"))
                        Assert.StartsWith("Survey Ended,", log.Last())
                        Assert.Single(Directory.GetFiles(Path.GetDirectoryName(DataFile(r, "")), r & "#*INVENTORY*"))
+
+                       ' RESET ends the survey: the link buttons come back.
+                       b.butreset.PerformClick()
+                       Assert.True(b.ButNextLink.Visible And b.ButPrevLink.Visible And b.butExit.Enabled And b.buttonsurveystarted.Enabled)
                    Finally
                        b.Close()
                        m.llat.Text = keep(0) : m.llon.Text = keep(1) : m.lelev.Text = keep(2) : m.ltyd.Text = keep(3)
