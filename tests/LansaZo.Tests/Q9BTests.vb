@@ -64,8 +64,16 @@ Public Class Q9BTests
         Dim gui = LansaZo.My.MyProject.Forms.fMainGUI
         Ui.OnForm(Function(f) f Is gui,
                   Sub(f)
+                      ' The map's own setup (Timer1) runs first, as it does before a user can click.
+                      Dim t0 = Now
+                      Do While gui.Timer1.Enabled AndAlso (Now - t0).TotalSeconds < 3
+                          Application.DoEvents()
+                      Loop
                       For i = 1 To numbers.Length
                           gui.Links(i, 0) = 9000 + i
+                          gui.Links(i, 1) = 9100 + i
+                          gui.gps_Lat(9000 + i) = -23.9 - i / 100 : gui.gps_Lat(9100 + i) = -23.91 - i / 100
+                          gui.gps_Lon(9000 + i) = 29.4 + i / 100 : gui.gps_Lon(9100 + i) = 29.41 + i / 100
                           gui.Links(i, 2) = 1000 * numbers(i - 1) + 234
                           gui.gps_Link(9000 + i) = road & "_" & Format(numbers(i - 1), "000")
                           If numbers(i - 1) = n Then gui.nSelectedLink = i

@@ -9,6 +9,11 @@ Imports System.Threading
 Public Module Ui
     Private ReadOnly started As New ManualResetEventSlim(False)
     Private host As Control
+    ''' <summary>
+    ''' What a timer or event of the program threw on the UI thread outside the test body's own
+    ''' call: the running test fails with it.
+    ''' </summary>
+    Private uiError As Exception
 
     Private Sub Start()
         SyncLock started
@@ -18,6 +23,8 @@ Public Module Ui
                                     c.CreateControl()
                                     Dim h As IntPtr = c.Handle
                                     host = c
+                                    Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                    AddHandler Application.ThreadException, Sub(sender, e) uiError = e.Exception
                                     started.Set()
                                     Application.Run()
                                 End Sub)
@@ -39,6 +46,8 @@ Public Module Ui
                                               err = ex
                                           End Try
                                       End Sub))
+        If err Is Nothing Then err = uiError
+        uiError = Nothing
         If err IsNot Nothing Then Throw New Exception(err.GetType().Name & ": " & err.Message, err)
     End Sub
 
