@@ -366,7 +366,7 @@ Partial Public Class fBlock
 
     Public Sub TakePhoto()
 
-        Dim photo_path As String = fMain.tDataDirectoryData.Text & "\video\front\"
+        Dim photo_path As String = fMain.tDataDirectoryData.Text & "\Video\Front\"
         Dim jpgname As String = "Link_0000.000.jpg"
         Dim bmpfullname As String = "Link_0000.000.bmp"
         Dim pngname As String = "Link_0000.000.png"
@@ -374,7 +374,7 @@ Partial Public Class fBlock
 
 
         photo_path = photo_path & Trim(tLink.Text)
-        ' MkDir creates only the last folder, so the video\front folder must already exist.
+        ' MkDir creates only the last folder, so the Video\Front folder must already exist.
         If Dir(photo_path, vbDirectory) = "" Then MkDir(photo_path)
         photo_path = photo_path & "\"
         photo_path = Replace(photo_path, "\", IO.Path.DirectorySeparatorChar)

@@ -361,13 +361,17 @@ Public Class BlockTests
     End Sub
 
     ''' <summary>
-    ''' With the camera on, PHOTO shows and takes a photo of the link into video\front\link.
+    ''' With the camera on, PHOTO shows and takes a photo of the link into Video\Front\link.
     ''' </summary>
     <Fact>
     Public Sub PhotoWithTheCameraOn()
         Ui.Run(Sub()
                    Dim m = Ui.Main()
-                   m.bUseCamera = True
+                   m.cbCamera.Checked = True
+                   Dim t0 = Now
+                   Do While m.VideoSourcePlayer1.GetCurrentVideoFrame() Is Nothing AndAlso (Now - t0).TotalSeconds < 5
+                       Application.DoEvents()
+                   Loop
                    Dim b = OpenBlock()
                    Try
                        Assert.True(b.ButPhoto.Visible)
@@ -378,12 +382,12 @@ Public Class BlockTests
                        Dim r = NewRoad()
                        PickOnMap(b, {r & "_001"}, 1, "Ga Molepo")
                        b.ButPhoto.PerformClick()
-                       Dim folder = Path.Combine(Application.StartupPath, "data", Format(Now, "yyyy-MM-dd"), "video", "front", r & "_001")
+                       Dim folder = Path.Combine(Application.StartupPath, "data", Format(Now, "yyyy-MM-dd"), "Video", "Front", r & "_001")
                        Assert.Equal("Captured Image to : " & folder & Path.DirectorySeparatorChar & r & "_001_0000.000.jpg", b.tStatus.Text)
-                       Assert.True(Directory.Exists(folder))
+                       Assert.True(File.Exists(Path.Combine(folder, r & "_001_0000.000.jpg")))
                    Finally
                        b.Close()
-                       m.bUseCamera = False
+                       m.cbCamera.Checked = False
                    End Try
                End Sub)
     End Sub
