@@ -487,13 +487,12 @@ Partial Public Class fQUARETRA9E
                     If Trim(aLine1) = "" Then Continue While
                     Parse = Split(sansSpace(aLine1), ",")
                     ' A row matches on its first four fields: district, local municipality,
-                    ' village and link. Only the file side is trimmed, so form text with stray
-                    ' spaces will not match. If several rows match, all are dropped and only the
-                    ' last one is rewritten.
-                    If Trim(Parse(0)) = tDistrict.Text And _
-                       Trim(Parse(1)) = tLM.Text And _
-                        Trim(Parse(2)) = tVillageName.Text And _
-                        Trim(Parse(3)) = tLink.Text Then
+                    ' village and link, with spaces stripped on both sides. If several rows
+                    ' match, all are dropped and only the last one is rewritten.
+                    If Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
+                       Trim(Parse(1)) = sansSpace(tLM.Text) And _
+                        Trim(Parse(2)) = sansSpace(tVillageName.Text) And _
+                        Trim(Parse(3)) = sansSpace(tLink.Text) Then
                         bFound = True
                         FoundRecord = True
                         aLine2 = aLine1
@@ -504,11 +503,12 @@ Partial Public Class fQUARETRA9E
                 If bFound = True Then
 
                     Parse = Split(sansSpace(aLine2), ",")
-                    ' Columns 4 to 7 of the existing row are moved to the end of the rewritten
-                    ' row, after the date. That row must have at least eight comma fields or
-                    ' indexing Parse(7) throws. The status gets a "NEW-" prefix here but not in
+                    ' Columns 9 to 12 of the existing row (sLat, sLon, eLat, eLon, which the map
+                    ' reads as the link's position) are kept at the end of the rewritten row,
+                    ' after the date. That row must have at least thirteen comma fields or
+                    ' indexing Parse(12) throws. The status gets a "NEW-" prefix here but not in
                     ' StatusA.txt.
-                    aLine1 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & ",QUARETRA9E," & tStartkm.Text & "," & tEndkm.Text & ",NEW-" & aStatus & "," & lDate.Text & "," & Parse(4) & "," & Parse(5) & "," & Parse(6) & "," & Parse(7)
+                    aLine1 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & ",QUARETRA9E," & tStartkm.Text & "," & tEndkm.Text & ",NEW-" & aStatus & "," & lDate.Text & "," & Parse(9) & "," & Parse(10) & "," & Parse(11) & "," & Parse(12)
                     swRCSV.WriteLine(aLine1)
 
 
@@ -547,10 +547,10 @@ Partial Public Class fQUARETRA9E
                 While srCSV.Peek <> -1
                     aLine = srCSV.ReadLine()
                     Parse = Split(sansSpace(aLine), ",")
-                    If Trim(Parse(0)) = tDistrict.Text And _
-                       Trim(Parse(1)) = tLM.Text And _
-                        Trim(Parse(2)) = tVillageName.Text And _
-                        Trim(Parse(3)) = tLink.Text Then
+                    If Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
+                       Trim(Parse(1)) = sansSpace(tLM.Text) And _
+                        Trim(Parse(2)) = sansSpace(tVillageName.Text) And _
+                        Trim(Parse(3)) = sansSpace(tLink.Text) Then
                         bFound = True
                     Else
                         swCSV.WriteLine(aLine)

@@ -16,13 +16,14 @@ Partial Public Class fQUARETRA9E
         lgpsfix.Text = fMain.lgpsfix.Text
         If bsurveystarted Then
             ' nlarge counts consecutive ticks whose step was over 50 m. After more than 200 such
-            ' ticks the survey stops, and distance and the first-point flag are reset so a restart
-            ' logs a new start line from zero.
+            ' ticks the survey stops and the form is reset (Start Survey and EXIT enabled again),
+            ' so a restart logs a new start line from zero.
             If nlarge > 200 Then 'poor gps reception
                 bsurveystarted = False
                 MsgBox("The GPS distance jumped more that 50m and could not recover within 30 seconds", MsgBoxStyle.Critical)
                 afstand = 0
                 totaldistance = 0
+                clean(0)
                 bfirstcoordinate = True
                 Exit Sub
             End If

@@ -376,6 +376,8 @@ Partial Public Class fQUARETRA9E
         Next nEvents
 hoofd2:
         If found = True Then
+            ' The previous link's answers are cleared first, so they are not saved for this one.
+            clean(0)
             tLink.Text = oldnaam
             tStartkm.Text = "0.000"
             If linksk > 0 Then
@@ -490,6 +492,8 @@ hoofd2:
         Next nEvents
 hoofd2:
         If found = True Then
+            ' The previous link's answers are cleared first, so they are not saved for this one.
+            clean(0)
             tLink.Text = oldnaam
             tStartkm.Text = "0.000"
             If linksk > 0 Then
