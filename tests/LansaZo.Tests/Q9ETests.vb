@@ -39,7 +39,7 @@ Public Class Q9ETests
         Dim m = Ui.Main()
         Q().Close()
         m.cbDebug.Checked = True
-        m.bUseCamera = camera
+        m.cbCamera.Checked = camera
         m.but9E.PerformClick()
         Dim f = Q()
         Dim sw = Stopwatch.StartNew()
@@ -329,19 +329,25 @@ Public Class Q9ETests
     Public Sub PhotoWithTheCameraOnGoesToTheLinksFolder()
         Ui.Run(Sub()
                    Dim f = Open9E(camera:=True)
+                   Dim player = Ui.Main().VideoSourcePlayer1
+                   Dim sw = Stopwatch.StartNew()
+                   While player.GetCurrentVideoFrame() Is Nothing AndAlso sw.ElapsedMilliseconds < 5000
+                       Pump(20)
+                   End While
                    Dim msg = Ui.CloseNextMessageBox()
                    f.ButPhoto.PerformClick()
                    Assert.Equal("Please select a Link", msg())
                    Dim road = SetMap("PHO", 1)
                    PickLink(f, road & "_001")
                    f.ButPhoto.PerformClick()
+                   f.ButPhoto.PerformClick()
                    Dim folder = Path.Combine(DataDir(), "video", "front", road & "_001")
-                   Assert.True(Directory.Exists(folder))
-                   Assert.Equal("Captured Image to : " & Path.Combine(folder, road & "_001_0000.000.jpg"), f.tStatus.Text)
-                   ' The camera stand-in delivers frames only once it runs (fMain's camera part).
-                   If LansaZo.My.MyProject.Forms.fMain.VideoSourcePlayer1.IsRunning Then
-                       Assert.True(File.Exists(Path.Combine(folder, road & "_001_0000.000.jpg")))
-                   End If
+                   Assert.Equal("Captured Image to : " & Path.Combine(folder, road & "_001_0000.001.jpg"), f.tStatus.Text)
+                   For Each name In {"_001_0000.000.jpg", "_001_0000.001.jpg"}
+                       Using img = Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(folder, road & name))))
+                           Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, img.RawFormat.Guid)
+                       End Using
+                   Next
                End Sub)
     End Sub
 
@@ -436,7 +442,7 @@ Public Class Q9ETests
 
     Private Shared Sub CleanUp()
         Ui.Main().cbDebug.Checked = False
-        Ui.Main().bUseCamera = False
+        Ui.Main().cbCamera.Checked = False
         Dim d = DataDir()
         If Directory.Exists(d) Then
             For Each fn In Directory.GetFiles(d, RunId & "*")
