@@ -200,6 +200,8 @@ Public Class Q9ETests
                    Assert.EndsWith(",0.000", lines(0))
                    Assert.Contains(lines, Function(l) l.StartsWith("Distance,"))
                    Assert.True(Val(f.ltotalafstand.Text) > 0)
+                   f.Button4.PerformClick()
+                   Assert.Equal(f.ltotalafstand.Text, f.tEndkm.Text)
                    f.butreset.PerformClick()
                End Sub)
     End Sub
@@ -456,7 +458,8 @@ Public Class Q9ETests
         End If
         For Each sf In {"StatusA.txt", "StatusNewA.txt"}
             If File.Exists(Startup(sf)) Then
-                File.WriteAllLines(Startup(sf), File.ReadAllLines(Startup(sf)).Where(Function(l) Not l.Contains("," & RunId)).ToArray())
+                Dim kept = File.ReadAllLines(Startup(sf)).Where(Function(l) Not l.Contains("," & RunId)).ToArray()
+                If kept.Length = 0 Then File.Delete(Startup(sf)) Else File.WriteAllLines(Startup(sf), kept)
             End If
         Next
     End Sub
