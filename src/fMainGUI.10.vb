@@ -64,7 +64,7 @@ Partial Public Class fMainGUI
                 labGPSLon.Text = fQUARETRA9E.llon.Text
                 labGPSLat.Text = fQUARETRA9E.llat.Text
             End If
-            If fMain.QUARETRA9or12 = "QUARETRA19" Then
+            If fMain.QUARETRA9or12 = "QUARETRA19" Or fMain.QUARETRA9or12 = "TMHBP" Or fMain.QUARETRA9or12 = "QUARETRA12" Then
                 labGPSLon.Text = fMain.llon.Text
                 labGPSLat.Text = fMain.llat.Text
             End If
@@ -111,9 +111,13 @@ Partial Public Class fMainGUI
             fQUARETRA19.bCancel = True
             fQUARETRA19.Show()
         End If
+        ' fBlock and fQUARETRA12 open the map modally and wait for their own flag.
+        If fMain.QUARETRA9or12 = "TMHBP" Then fBlock.bCancel = True
+        If fMain.QUARETRA9or12 = "QUARETRA12" Then fQUARETRA12.bCancel = True
 
 
 
+        If Me.Modal Then Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
     Private Sub ListVillages_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListVillages.SelectedIndexChanged
