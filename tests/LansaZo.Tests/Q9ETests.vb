@@ -67,6 +67,11 @@ Public Class Q9ETests
         Dim g = LansaZo.My.MyProject.Forms.fMainGUI
         Ui.OnForm(Function(x) x Is g,
                   Sub(x)
+                      ' The map's own setup (Timer1) runs first, as it does before a user can click.
+                      Dim sw = Stopwatch.StartNew()
+                      While g.Timer1.Enabled AndAlso sw.ElapsedMilliseconds < 3000
+                          Pump(20)
+                      End While
                       For i As Integer = 1 To g.nLinks
                           If g.gps_Link(g.Links(i, 0)) = link Then g.nSelectedLink = i
                       Next
@@ -74,9 +79,6 @@ Public Class Q9ETests
                       g.LSelectedPlace.Text = Village
                       g.labDistrict.Text = "CAPRICORN"
                       g.labLM.Text = "POLOKWANE"
-                      ' Under Mono a modal form that only hides leaves the other forms disabled;
-                      ' a dialog result ends it as Windows does.
-                      g.DialogResult = DialogResult.OK
                       g.butDone.PerformClick()
                   End Sub)
         f.butGUI.PerformClick()
