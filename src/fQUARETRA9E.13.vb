@@ -22,16 +22,16 @@ Partial Public Class fQUARETRA9E
     End Function
 
     ''' <summary>
-    ''' Saves the current camera frame as a JPEG in the link's own folder under video\front, named
+    ''' Saves the current camera frame as a JPEG in the link's own folder under Video\Front, named
     ''' by the distance shown.
     ''' </summary>
     Sub TakePhoto()
-        Dim dirstr As String = fMain.tDataDirectoryData.Text & "\video\front\" & Trim(tLink.Text)
+        Dim dirstr As String = fMain.tDataDirectoryData.Text & "\Video\Front\" & Trim(tLink.Text)
         Dim sName As String = "Link_0000.000.jpg"
         ' Val gives 0 while the label reads "Survey not Started".
         Dim nameval As Single = Val(ltotalafstand.Text)
 
-        ' CreateDirectory makes every missing level, video and front included.
+        ' CreateDirectory makes every missing level, Video and Front included.
         Directory.CreateDirectory(dirstr)
         dirstr = Replace(dirstr, "\", Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
 

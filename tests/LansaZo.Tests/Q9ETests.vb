@@ -345,7 +345,7 @@ Public Class Q9ETests
                    PickLink(f, road & "_001")
                    f.ButPhoto.PerformClick()
                    f.ButPhoto.PerformClick()
-                   Dim folder = Path.Combine(DataDir(), "video", "front", road & "_001")
+                   Dim folder = Path.Combine(DataDir(), "Video", "Front", road & "_001")
                    Assert.Equal("Captured Image to : " & Path.Combine(folder, road & "_001_0000.001.jpg"), f.tStatus.Text)
                    For Each name In {"_001_0000.000.jpg", "_001_0000.001.jpg"}
                        Using img = Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(folder, road & name))))
@@ -452,8 +452,8 @@ Public Class Q9ETests
             For Each fn In Directory.GetFiles(d, RunId & "*")
                 File.Delete(fn)
             Next
-            If Directory.Exists(Path.Combine(d, "video", "front")) Then
-                For Each dn In Directory.GetDirectories(Path.Combine(d, "video", "front"), RunId & "*")
+            If Directory.Exists(Path.Combine(d, "Video", "Front")) Then
+                For Each dn In Directory.GetDirectories(Path.Combine(d, "Video", "Front"), RunId & "*")
                     Directory.Delete(dn, True)
                 Next
             End If
