@@ -26,16 +26,6 @@ Public Class Q19Tests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>
-    ''' Mono's ShowDialog disables the other open forms and enables them again only when the dialog
-    ''' is closed; the map's LOAD and CANCEL hide it (Me.Hide), which leaves fMain and this form
-    ''' disabled. Until the map ends its dialog otherwise, the test enables them as they were.
-    ''' </summary>
-    Private Shared Sub EnableAfterMap(ByVal f As Form)
-        Ui.Main().Enabled = True
-        f.Enabled = True
-    End Sub
-
     ''' <summary>Every control of type T under c, in control order.</summary>
     Private Shared Function AllOf(Of T As Control)(ByVal c As Control) As List(Of T)
         Dim found As New List(Of T)
@@ -211,12 +201,13 @@ Public Class Q19Tests
                        ShowPageOf(f.tMC_GI_RN)
                        Ui.OnForm(Function(x) x Is gui,
                                  Sub(x)
+                                     Ui.Pump(Function() Not gui.Timer1.Enabled)
                                      gui.LSelectedLink.Text = "D4050"
                                      gui.LSelectedPlace.Text = "Elim"
                                      gui.butDone.PerformClick()
                                  End Sub)
                        f.butGUI.PerformClick()
-                       EnableAfterMap(f)
+                       Assert.True(f.Enabled AndAlso Ui.Main().Enabled)
                        Assert.False(f.bCancel)
                        Assert.Equal("D4050", f.tMC_GI_RN.Text)
                        Assert.Equal("Elim", f.tMC_Village.Text)
@@ -226,26 +217,25 @@ Public Class Q19Tests
                        ShowPageOf(f.tLC_GI_RNr)
                        Ui.OnForm(Function(x) x Is gui,
                                  Sub(x)
+                                     Ui.Pump(Function() Not gui.Timer1.Enabled)
                                      gui.LSelectedLink.Text = "D3652"
                                      gui.LSelectedPlace.Text = "No Place Selected"
                                      gui.butDone.PerformClick()
                                  End Sub)
                        f.butGUI.PerformClick()
-                       EnableAfterMap(f)
                        Assert.Equal("D3652", f.tLC_GI_RNr.Text)
                        Assert.Equal("Not Selected", f.tLC_Village.Text)
                        ' CANCEL leaves the boxes as they were.
                        Ui.OnForm(Function(x) x Is gui,
                                  Sub(x)
+                                     Ui.Pump(Function() Not gui.Timer1.Enabled)
                                      gui.LSelectedLink.Text = "D9999"
                                      gui.butCancel.PerformClick()
                                  End Sub)
                        f.butGUI.PerformClick()
-                       EnableAfterMap(f)
                        Assert.True(f.bCancel)
                        Assert.Equal("D3652", f.tLC_GI_RNr.Text)
                    Finally
-                       EnableAfterMap(f)
                        f.Close()
                    End Try
                End Sub)

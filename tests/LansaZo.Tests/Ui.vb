@@ -52,6 +52,19 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' Lets the program's timers and events run, as while a user waits, until the condition holds
+    ''' or the time is up.
+    ''' </summary>
+    Public Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal ms As Integer = 4000)
+        Dim t0 As Integer = Environment.TickCount
+        While Environment.TickCount - t0 < ms
+            Application.DoEvents()
+            If until() Then Return
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>
     ''' The program's main form as the program starts it: its default instance, loaded.
     ''' </summary>
     Public Function Main() As LansaZo.fMain
