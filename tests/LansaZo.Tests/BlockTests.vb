@@ -15,21 +15,12 @@ Public Class BlockTests
         Return "BK" & (DateTime.Now.Ticks \ 10000000 Mod 10000000).ToString() & nRoad
     End Function
 
-    ''' <summary>Lets the form's timers and the message loop run until the condition holds.</summary>
-    Private Shared Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal ms As Integer = 4000)
-        Dim sw = Stopwatch.StartNew()
-        Do Until until() OrElse sw.ElapsedMilliseconds > ms
-            Application.DoEvents()
-            Thread.Sleep(10)
-        Loop
-    End Sub
-
     Private Shared Function OpenBlock() As LansaZo.fBlock
         Dim m = Ui.Main()
         m.butBlock.PerformClick()
         Dim b = LansaZo.My.MyProject.Forms.fBlock
         ' Timer2 does the start-up clear 250 ms after load and then switches itself off.
-        Pump(Function() Not b.Timer2.Enabled)
+        Ui.Pump(Function() Not b.Timer2.Enabled)
         Return b
     End Function
 
@@ -57,7 +48,7 @@ Public Class BlockTests
                   Sub(f)
                       Dim g = DirectCast(f, LansaZo.fMainGUI)
                       ' The map preselects a district on its first timer tick.
-                      Pump(Function() Not g.Timer1.Enabled)
+                      Ui.Pump(Function() Not g.Timer1.Enabled)
                       For i = 1 To links.Length
                           g.gps_Link(i) = links(i - 1) : g.Links(i, 0) = i : g.Links(i, 2) = 1000 + 250 * i
                       Next
@@ -198,10 +189,10 @@ Public Class BlockTests
                        Assert.True(b.loginvitem.Enabled)
                        Assert.False(b.ButNextLink.Visible)
 
-                       Pump(Function() b.lloginv.Items.Count > 0)
+                       Ui.Pump(Function() b.lloginv.Items.Count > 0)
                        ' About 20 m north.
                        m.llat.Text = "-24.9998200"
-                       Pump(Function() Val(b.ltotalafstand.Text) > 0)
+                       Ui.Pump(Function() Val(b.ltotalafstand.Text) > 0)
                        Assert.InRange(Val(b.ltotalafstand.Text), 0.015, 0.025)
 
                        Save(b, Function(d) d.butPart)

@@ -4,15 +4,6 @@ Imports System.Drawing.Imaging
 ''' fMain's jobs as a user meets them: a manual button, the GPS port, the debug switch, the camera.
 ''' </summary>
 Public Class MainTests
-    ''' <summary>Lets the UI thread run (timers, the camera's frames) until cond holds or 5 s pass.</summary>
-    Private Shared Sub Pump(ByVal cond As Func(Of Boolean))
-        Dim t0 As Date = Now
-        Do Until cond() OrElse (Now - t0).TotalSeconds > 5
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     ''' <summary>Writes one NMEA sentence (body without $ and checksum) as a receiver does.</summary>
     Private Shared Sub Send(ByVal w As Stream, ByVal body As String)
         Dim cs As Integer = 0
@@ -32,7 +23,7 @@ Public Class MainTests
         LansaZo.My.MyProject.Forms.fQUARETRA12 = Nothing
         f.but12.PerformClick()
         Dim q12 = LansaZo.My.MyProject.Forms.fQUARETRA12
-        Pump(Function() Not q12.Timer2.Enabled)
+        Ui.Pump(Function() Not q12.Timer2.Enabled)
         Return q12
     End Function
 
@@ -85,14 +76,14 @@ Public Class MainTests
                        Assert.True(f.bUseGPS)
                        Using w As New FileStream(b, FileMode.Open, FileAccess.Write)
                            Send(w, "GPGGA,123519.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,")
-                           Pump(Function() f.ltyd.Text = "123519.00")
+                           Ui.Pump(Function() f.ltyd.Text = "123519.00")
                            Assert.Equal({"-23.9000000", "29.4500000", "1250.0", "123519.00", "Fix"}, {f.llat.Text, f.llon.Text, f.lelev.Text, f.ltyd.Text, f.lgpsfix.Text})
                            Assert.Equal(Color.Green, f.lgpsfix.BackColor)
                            Send(w, "GNGGA,123520.00,5130.0000,N,00007.6500,W,2,08,0.9,35.25,M,47.0,M,,")
-                           Pump(Function() f.ltyd.Text = "123520.00")
+                           Ui.Pump(Function() f.ltyd.Text = "123520.00")
                            Assert.Equal({"51.5000000", "-0.1275000", "35.3"}, {f.llat.Text, f.llon.Text, f.lelev.Text})
                            Send(w, "GPGGA,123521.00,,,,,0,00,99.9,,M,,M,,")
-                           Pump(Function() f.lgpsfix.Text = "No Fix")
+                           Ui.Pump(Function() f.lgpsfix.Text = "No Fix")
                            Assert.Equal(Color.Red, f.lgpsfix.BackColor)
                            Assert.Equal({"51.5000000", "-0.1275000", "35.3", "123520.00"}, {f.llat.Text, f.llon.Text, f.lelev.Text, f.ltyd.Text})
                        End Using
@@ -119,7 +110,7 @@ Public Class MainTests
                        Dim q12 = OpenNewQ12(f)
                        q12.tLink.Text = link
                        q12.buttonsurveystarted.PerformClick()
-                       Pump(Function() Val(q12.ltotalafstand.Text) > 0)
+                       Ui.Pump(Function() Val(q12.ltotalafstand.Text) > 0)
                        Assert.True(Val(q12.ltotalafstand.Text) > 0, q12.ltotalafstand.Text)
                    Finally
                        f.cbDebug.Checked = False
@@ -139,7 +130,7 @@ Public Class MainTests
                    f.cbCamera.Checked = True
                    Try
                        Assert.True(f.bUseCamera)
-                       Pump(Function()
+                       Ui.Pump(Function()
                                 Using frame = f.VideoSourcePlayer1.GetCurrentVideoFrame()
                                     Return frame IsNot Nothing
                                 End Using

@@ -12,20 +12,12 @@ Public Class Q9BTests
         Return LansaZo.My.MyProject.Forms.fQUARETRA9B
     End Function
 
-    Private Shared Sub Pump(ByVal done As Func(Of Boolean), Optional ByVal secs As Double = 10)
-        Dim t0 = DateTime.Now
-        Do Until done() OrElse (DateTime.Now - t0).TotalSeconds > secs
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop
-    End Sub
-
     ''' <summary>fMain with debug distance on, its 9B button clicked, the form loaded.</summary>
     Private Shared Function Open9B() As LansaZo.fQUARETRA9B
         Dim m = Ui.Main()
         m.cbDebug.Checked = True
         m.but9B.PerformClick()
-        Pump(Function() Q().klaargeload)
+        Ui.Pump(Function() Q().klaargeload)
         Return Q()
     End Function
 
@@ -156,7 +148,7 @@ Public Class Q9BTests
                        f.buttonsurveystarted.PerformClick()
                        Assert.False(f.butExit.Enabled)
                        Dim log = DataFile("QC", 1, "INVENTORY")
-                       Pump(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Count(Function(l) l.StartsWith("Distance,")) >= 2)
+                       Ui.Pump(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Count(Function(l) l.StartsWith("Distance,")) >= 2)
                        Dim lines = File.ReadAllLines(log)
                        Assert.StartsWith("Survey Started,", lines(0))
                        Assert.EndsWith(",1.200", lines(0))

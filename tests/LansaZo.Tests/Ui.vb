@@ -55,7 +55,7 @@ Public Module Ui
     ''' Lets the program's timers and events run, as while a user waits, until the condition holds
     ''' or the time is up.
     ''' </summary>
-    Public Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal ms As Integer = 4000)
+    Public Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal ms As Integer = 10000)
         Dim t0 As Integer = Environment.TickCount
         While Environment.TickCount - t0 < ms
             Application.DoEvents()
