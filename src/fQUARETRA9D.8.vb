@@ -201,26 +201,26 @@ Partial Public Class fQUARETRA9D
                 ' Degree is read from the label text with Val, so non-numeric text writes 0.
                 ' Extent comes from dbuttonExtent rows 8 to 14, the same rows as in the grid
                 ' above.
-                sw.WriteLine("Block Cracks (Degree)=" & Format(Val(LF8d.Text), "0"))
-                sw.WriteLine("Block Cracks (Extent)=" & Format(dbuttonExtent(8), "0"))
+                sw.WriteLine("Spalled/Cracked/Broken Blocks (Degree)=" & Format(Val(LF8d.Text), "0"))
+                sw.WriteLine("Spalled/Cracked/Broken Blocks (Extent)=" & Format(dbuttonExtent(8), "0"))
 
-                sw.WriteLine("Longitudinal Cracks (Degree)=" & Format(Val(LF9d.Text), "0"))
-                sw.WriteLine("Longitudinal Cracks (Extent)=" & Format(dbuttonExtent(9), "0"))
+                sw.WriteLine("Block Surface Integrity (Durability) (Degree)=" & Format(Val(LF9d.Text), "0"))
+                sw.WriteLine("Block Surface Integrity (Durability) (Extent)=" & Format(dbuttonExtent(9), "0"))
 
-                sw.WriteLine("Transverse Cracks (Degree)=" & Format(Val(LF10d.Text), "0"))
-                sw.WriteLine("Transverse Cracks (Extent)=" & Format(dbuttonExtent(10), "0"))
+                sw.WriteLine("Loss of Jointing Sand (Degree)=" & Format(Val(LF10d.Text), "0"))
+                sw.WriteLine("Loss of Jointing Sand (Extent)=" & Format(dbuttonExtent(10), "0"))
 
-                sw.WriteLine("Crocodile Cracks (Degree)=" & Format(Val(LF11d.Text), "0"))
-                sw.WriteLine("Crocodile Cracks (Extent)=" & Format(dbuttonExtent(11), "0"))
+                sw.WriteLine("Edge Restraint/Anchor Beam Damage (Degree)=" & Format(Val(LF11d.Text), "0"))
+                sw.WriteLine("Edge Restraint/Anchor Beam Damage (Extent)=" & Format(dbuttonExtent(11), "0"))
 
-                sw.WriteLine("Pumping (Degree)=" & Format(Val(LF12d.Text), "0"))
-                sw.WriteLine("Pumping (Extent)=" & Format(dbuttonExtent(12), "0"))
+                sw.WriteLine("Rutting (Degree)=" & Format(Val(LF12d.Text), "0"))
+                sw.WriteLine("Rutting (Extent)=" & Format(dbuttonExtent(12), "0"))
 
-                sw.WriteLine("Rutting (Degree)=" & Format(Val(LF13d.Text), "0"))
-                sw.WriteLine("Rutting (Extent)=" & Format(dbuttonExtent(13), "0"))
+                sw.WriteLine("Pothole/Patching/Reinstatements (Degree)=" & Format(Val(LF13d.Text), "0"))
+                sw.WriteLine("Pothole/Patching/Reinstatements (Extent)=" & Format(dbuttonExtent(13), "0"))
 
-                sw.WriteLine("Undulations/Settlement (Degree)=" & Format(Val(LF14d.Text), "0"))
-                sw.WriteLine("Undulations/Settlement (Extent)=" & Format(dbuttonExtent(14), "0"))
+                sw.WriteLine("Undulation/Shoving (Degree)=" & Format(Val(LF14d.Text), "0"))
+                sw.WriteLine("Undulation/Shoving (Extent)=" & Format(dbuttonExtent(14), "0"))
 
 
                 sw.WriteLine("##### Functional Assessment #####")
@@ -401,12 +401,11 @@ Partial Public Class fQUARETRA9D
                     End If
 
                     ' Every non-blank line needs at least four comma fields. A line is matched on
-                    ' district, municipality, village and link, with the file side trimmed and the
-                    ' text boxes taken as they are.
+                    ' district, municipality, village and link, both sides without spaces.
                     adminfields = Split(sansSpace(l1), ",")
 
                     ' remove any to be added
-                    If Trim(adminfields(0)) = tDistrict.Text And Trim(adminfields(1)) = tLM.Text And Trim(adminfields(2)) = tVillageName.Text And Trim(adminfields(3)) = tLink.Text Then
+                    If Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
                         lex = True
                         lekkerso = True
                         ' All matching lines are dropped and only the last one is kept in rows. So
@@ -422,10 +421,10 @@ Partial Public Class fQUARETRA9D
                     ' update link status - by dropping the old link status line, and adding a replacement link status line
                     adminfields = Split(sansSpace(rows), ",")
 
-                    ' The replacement keeps fields 4 to 7 of the old line, so a matched line needs
-                    ' at least eight fields. It is written at the end of the file rather than in
+                    ' The replacement keeps the old line's coordinates, fields 9 to 12 (sLat, sLon,
+                    ' eLat, eLon), so a matched line needs all thirteen fields. It is written at the end of the file rather than in
                     ' the old position, with the status prefixed, for example "NEW-PART".
-                    l1 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & ",QUARETRA9D," & tStartkm.Text & "," & tEndkm.Text & ",NEW-" & statustext & "," & lDate.Text & "," & adminfields(4) & "," & adminfields(5) & "," & adminfields(6) & "," & adminfields(7)
+                    l1 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & ",QUARETRA9D," & tStartkm.Text & "," & tEndkm.Text & ",NEW-" & statustext & "," & lDate.Text & "," & adminfields(9) & "," & adminfields(10) & "," & adminfields(11) & "," & adminfields(12)
                     sw3.WriteLine(l1)
                 End If
 
@@ -464,7 +463,7 @@ Partial Public Class fQUARETRA9D
                         adminfields = Split(sansSpace(l1), ",")
 
                         ' remove any to be added
-                        If Trim(adminfields(0)) = tDistrict.Text And Trim(adminfields(1)) = tLM.Text And Trim(adminfields(2)) = tVillageName.Text And Trim(adminfields(3)) = tLink.Text Then
+                        If Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
                             lex = True
                         Else
                             sw4.WriteLine(l1)
