@@ -422,8 +422,9 @@ Partial Public Class fQUARETRA9D
                     adminfields = Split(sansSpace(rows), ",")
 
                     ' The replacement keeps the old line's coordinates, fields 9 to 12 (sLat, sLon,
-                    ' eLat, eLon), so a matched line needs all thirteen fields. It is written at the end of the file rather than in
-                    ' the old position, with the status prefixed, for example "NEW-PART".
+                    ' eLat, eLon), so a matched line needs all thirteen fields. It is written at the
+                    ' end of the file rather than in the old position, with the status prefixed, for
+                    ' example "NEW-PART".
                     l1 = tDistrict.Text & "," & tLM.Text & "," & tVillageName.Text & "," & tLink.Text & ",QUARETRA9D," & tStartkm.Text & "," & tEndkm.Text & ",NEW-" & statustext & "," & lDate.Text & "," & adminfields(9) & "," & adminfields(10) & "," & adminfields(11) & "," & adminfields(12)
                     sw3.WriteLine(l1)
                 End If
