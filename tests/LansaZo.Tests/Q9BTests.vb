@@ -369,6 +369,9 @@ Public Class Q9BTests
     Public Sub PhotoIsNamedByLinkAndKmAndNeverOverwrites()
         Ui.Run(Sub()
                    Cleanup("QK")
+                   Dim m = Ui.Main()
+                   m.cbCamera.Checked = True
+                   Ui.Pump(Function() m.VideoSourcePlayer1.GetCurrentVideoFrame() IsNot Nothing)
                    Try
                        Dim f = Open9B()
                        ' The camera switched on, as Form1_Load shows the button then.
@@ -383,11 +386,12 @@ Public Class Q9BTests
                        f.ButPhoto.PerformClick()
                        Assert.Equal("Captured Image to : " & folder & "QK_001_0000.000.jpg", f.tStatus.Text)
                        Assert.True(Directory.Exists(folder))
-                       If LansaZo.My.MyProject.Forms.fMain.VideoSourcePlayer1.IsRunning Then Assert.True(File.Exists(folder & "QK_001_0000.000.jpg"))
+                       Assert.True(File.Exists(folder & "QK_001_0000.000.jpg"))
                        File.WriteAllText(folder & "QK_001_0000.000.jpg", "taken")
                        f.ButPhoto.PerformClick()
                        Assert.EndsWith("QK_001_0000.001.jpg", f.tStatus.Text)
                    Finally
+                       m.cbCamera.Checked = False
                        Q().bUseCamera = False
                        Q().ButPhoto.Visible = False
                        Cleanup("QK")

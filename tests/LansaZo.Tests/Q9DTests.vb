@@ -108,12 +108,16 @@ Public Class Q9DTests
                           g.butCancel.PerformClick()
                           Return
                       End If
+                      Ui.Pump(Function() Not g.Timer1.Enabled)
                       Dim nums = {1, 2, 4}
                       Dim lens = {1234, 800, 2500}
                       g.nLinks = 3
                       For k As Integer = 1 To 3
                           g.gps_Link(k) = L(nums(k - 1))
+                          g.gps_Lat(k) = -23.9 - k / 100 : g.gps_Lat(10 + k) = -23.91 - k / 100
+                          g.gps_Lon(k) = 29.4 + k / 100 : g.gps_Lon(10 + k) = 29.41 + k / 100
                           g.Links(k, 0) = k
+                          g.Links(k, 1) = 10 + k
                           g.Links(k, 2) = lens(k - 1)
                           If nums(k - 1) = n Then g.nSelectedLink = k
                       Next
@@ -127,11 +131,7 @@ Public Class Q9DTests
         f.butGUI.PerformClick()
         armed = False
         Assert.True(opened, "the map did not open")
-        ' Mono leaves every form disabled when a modal dialog ends with Hide, as the map's
-        ' LOAD/CANCEL do; the map part mends that, until then the tests go on with the forms enabled.
-        For Each fo As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            fo.Enabled = True
-        Next
+        Assert.True(f.Enabled, "the form stays disabled after the map")
     End Sub
 
     ''' <summary>A mouse click on a tile (PictureBox), as the designer's Click handlers receive it.</summary>
@@ -417,7 +417,7 @@ Public Class Q9DTests
                    ' Camera ticked on fMain before the form is made, which copies the setting.
                    Dim m = Ui.Main()
                    m.cbCamera.Checked = True
-                   m.bUseCamera = True
+                   Ui.Pump(Function() m.VideoSourcePlayer1.GetCurrentVideoFrame() IsNot Nothing)
                    Try
                        Dim f = Open()
                        Assert.True(f.ButPhoto.Visible)
@@ -429,14 +429,10 @@ Public Class Q9DTests
                        f.ButPhoto.PerformClick()
                        Dim folder As String = m.tDataDirectoryData.Text & "\Video\Front\" & L(1)
                        Assert.True(Directory.Exists(folder))
-                       ' The camera stand-in (fMain's part) has to be running for a frame to exist.
-                       If m.VideoSourcePlayer1.IsRunning Then
-                           Assert.True(File.Exists(folder & "\" & L(1) & "_0000.000.jpg"))
-                           Assert.StartsWith("Captured Image to : ", f.tStatus.Text)
-                       End If
+                       Assert.True(File.Exists(folder & "\" & L(1) & "_0000.000.jpg"))
+                       Assert.StartsWith("Captured Image to : ", f.tStatus.Text)
                    Finally
                        m.cbCamera.Checked = False
-                       m.bUseCamera = False
                    End Try
                End Sub)
     End Sub
