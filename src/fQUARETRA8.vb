@@ -533,8 +533,13 @@ Public Class fQUARETRA8
     End Sub
 
     Private Sub butPaintTR_Click(sender As Object, e As EventArgs) Handles butPaintTR.Click
-        ' Shell starts Paint and returns at once; nothing waits for it to close.
-        Shell("MSPaint", vbNormalFocus)
+        ' Shell starts Paint and returns at once; nothing waits for it to close. Where there is no
+        ' Paint (under Mono), the error is shown instead of ending the program.
+        Try
+            Shell("MSPaint", vbNormalFocus)
+        Catch Ex As Exception
+            MsgBox("Cannot start Paint. Original error: " & Ex.Message)
+        End Try
     End Sub
 
     Private Sub butClearTRPic_Click(sender As Object, e As EventArgs) Handles butClearTRPic.Click

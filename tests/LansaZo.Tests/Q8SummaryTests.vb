@@ -91,6 +91,9 @@ Public Class Q8SummaryTests
                    q8.TR_PicLocation.Image = New Bitmap(4, 4)
                    q8.butClearTRPic.PerformClick()
                    Assert.Null(q8.TR_PicLocation.Image)
+                   Dim paint = Ui.CloseNextMessageBox()
+                   q8.butPaintTR.PerformClick()
+                   Assert.StartsWith("Cannot start Paint.", paint())
                End Sub)
     End Sub
 
