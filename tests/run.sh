@@ -15,7 +15,8 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 cd tests/LansaZo.Tests/bin/Debug/net48
 # The runner sits next to LansaZo.exe, so Application.StartupPath is the program's folder.
-LD_PRELOAD=$shim MONO_IOMAP=all LANG=C LC_ALL=C mono --debug xunit.console.exe LansaZo.Tests.dll "$@" 2>&1 | tee tests.log
+# A modal box that no test answers would wait for ever: the run is cut off after 25 minutes.
+LD_PRELOAD=$shim MONO_IOMAP=all LANG=C LC_ALL=C timeout 1500 mono --debug xunit.console.exe LansaZo.Tests.dll "$@" 2>&1 | tee tests.log
 rc=${PIPESTATUS[0]}
 total=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' tests.log | tail -1)
 if [ -n "$total" ]; then

@@ -246,6 +246,9 @@ Public Class Q19Tests
         Ui.Run(Sub()
                    Dim f = OpenQ19()
                    Dim sketch = Path.Combine(Path.GetTempPath(), "q19sketch" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".jpg")
+                   ' Mono's file dialog opens on the Desktop folder (the form's c:\ folder is not there)
+                   ' and stops with a message box where a new machine has none.
+                   Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                    Using bmp As New Bitmap(40, 30)
                        bmp.Save(sketch, Imaging.ImageFormat.Jpeg)
                    End Using
