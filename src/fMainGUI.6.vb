@@ -434,6 +434,7 @@ L2:
         Else
             If File.Exists(sshapefile) = True Then
                 nLinks = 0
+                nPlacesVert = 0
                 With v
                     .OpenShape(sshapefile, 0, 1)
                     ListBox2.Items.Add(sshapefile)
@@ -451,8 +452,8 @@ L2:
                     For x = 1 To .RecordCount
                         For i = 1 To .Parts.Count
                             For x0 = .Parts.Item(i).Begins To .Parts.Item(i).Ends
-                                ' nPlacesVert is incremented before each store, so index 1 is left
-                                ' unused in this path.
+                                ' nPlacesVert starts at 0 here and is incremented before each store,
+                                ' so the first vertex goes to index 1, as in the .bin path.
                                 nPlacesVert = nPlacesVert + 1
                                 If x0 = .Parts.Item(i).Begins Then
                                     nPlaces = nPlaces + 1

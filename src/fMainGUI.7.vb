@@ -154,6 +154,7 @@ Partial Public Class fMainGUI
 
             If File.Exists(sshapefile) Then
                 nRAL = 0
+                nRALVert = 0
                 With shp
                     .OpenShape(sshapefile, ArcViewShapeFileDLL.ShapeFiles.eNew.sfOpen, ArcViewShapeFileDLL.ShapeFiles.eShapeType.EsriPolyLine)
                     ListBox2.Items.Add(sshapefile)
