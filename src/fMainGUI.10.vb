@@ -154,8 +154,8 @@ Partial Public Class fMainGUI
 
                 ' Links(n, 0) holds the index into gps_Link for link n.
                 LSelectedLink.Text = gps_Link(Links(nSelectedLink, 0))
-                FindinBridgesorCulverts(LSelectedLink.Text)
                 LSelectedPlace.Text = Links_Villages(nSelectedLink)
+                FindinBridgesorCulverts(LSelectedLink.Text)
             End If
             drawgps(0)
             butSelectLink_Click(sender, e)
