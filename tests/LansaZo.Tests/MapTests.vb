@@ -188,6 +188,18 @@ Public Class MapTests
                End Sub)
     End Sub
 
+    ''' <summary>Slip: the .shp readers of places and RAL roads left vertex slot 1 empty, and the map drew from it.</summary>
+    <Fact>
+    Public Sub ReadFillsPlacesAndRalRoadsFromSlotOne()
+        Ui.Run(Sub()
+                   Dim g = OpenAndRead("QUARETRA12")
+                   Assert.Equal(New Object() {"Seleka", -23.605, 27.665}, {g.Places_Name(1), g.Places_Lat(1), g.Places_Lon(1)})
+                   ' The RAL arrays are private to the form.
+                   Dim ral = Function(n As String) CType(GetType(fMainGUI).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g), Array).GetValue(1)
+                   Assert.Equal(New Object() {"D3500", -23.6, 27.73}, {ral("RAL_Name"), ral("RAL_Lat"), ral("RAL_Lon")})
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub ZoomInAndOutAroundTheClickWithTheirCursors()
         Ui.Run(Sub()
@@ -589,6 +601,28 @@ Public Class MapTests
                        Assert.False(g.ListBMSLinks.Visible)
                    Finally
                        f19.nListLinksBMS = 0
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>Slip: a link picked from ListBMSLinks was named after its village, not the structure's place.</summary>
+    <Fact>
+    Public Sub Quaretra19StructureLinkFromTheListNamesTheStructuresPlace()
+        Ui.Run(Sub()
+                   Dim fb = Path.Combine(Application.StartupPath, "Shapes", "Bridges_2BS.txt")
+                   Dim keep = File.ReadAllText(fb)
+                   Try
+                       File.WriteAllLines(fb, {"WATERBERG,LEPHALALE,Matlou,LH2_010,B1"})
+                       LansaZo.My.MyProject.Forms.fQUARETRA19 = Nothing
+                       Ui.Main().but19.PerformClick()
+                       Dim g = OpenAndRead("QUARETRA19")
+                       g.butSelectLink.PerformClick()
+                       g.ListBMSLinks.SelectedIndex = 0
+                       Assert.Equal("LH2_010", g.LSelectedLink.Text)
+                       Assert.Equal("Matlou", g.LSelectedPlace.Text)
+                   Finally
+                       File.WriteAllText(fb, keep)
+                       LansaZo.My.MyProject.Forms.fQUARETRA19.Close()
                    End Try
                End Sub)
     End Sub
