@@ -179,10 +179,13 @@ Partial Public Class fQUARETRA12
                 ch1 = sr.ReadLine()
             End While
         End Using
-        ' The saved values are used only when the saved LM equals the LM chosen in fMain.
-        ' Otherwise LMs and the evaluator reset to "None" and the district comes from the table
-        ' below.
-        If SelectedLM <> fMain.LabelLM.Text Then
+        ' An fMain LM beginning with ALL means no LM restriction, as the map reads it: the form
+        ' keeps its district, LM and LMs, so a link picked on the map keeps its district and LM.
+        ' Otherwise the saved values are used only when the saved LM equals the LM chosen in fMain;
+        ' when it differs, LMs and the evaluator reset to "None" and the district comes from the
+        ' table below.
+        If Mid(UCase(fMain.LabelLM.Text), 1, 3) = "ALL" Then
+        ElseIf SelectedLM <> fMain.LabelLM.Text Then
             tLM.Text = fMain.LabelLM.Text
             tLMs.Text = "None"
             tevaluator.Text = "None"

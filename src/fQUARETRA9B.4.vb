@@ -44,10 +44,13 @@ Partial Public Class fQUARETRA9B
                 line = configreader.ReadLine
             Loop
         End Using
-        ' When the municipality saved in the config differs from the one picked on the main form,
-        ' the saved LMs and assessor are dropped. The district is derived from the municipality
-        ' name, and a name not listed below leaves tDistrict as it was.
-        If SelectedLM <> fMain.LabelLM.Text Then
+        ' A main-form LM beginning with ALL means no LM restriction, as the map reads it: the form
+        ' keeps its district, LM and LMs, so a link picked on the map keeps its district and LM.
+        ' Otherwise, when the municipality saved in the config differs from the one picked on the
+        ' main form, the saved LMs and assessor are dropped. The district is derived from the
+        ' municipality name, and a name not listed below leaves tDistrict as it was.
+        If Mid(UCase(fMain.LabelLM.Text), 1, 3) = "ALL" Then
+        ElseIf SelectedLM <> fMain.LabelLM.Text Then
             tLM.Text = fMain.LabelLM.Text
             tLMs.Text = "None"
             tAssessor.Text = "None"

@@ -151,10 +151,13 @@ Partial Public Class fQUARETRA9D
             Loop
         End Using
 
-        ' When the saved LM differs from the one on fMain, the saved LMs and assessor are dropped
-        ' and the district comes from the table below. An LM not in the table leaves tDistrict
-        ' unchanged.
-        If Not SelectedLM = fMain.LabelLM.Text Then
+        ' An fMain LM beginning with ALL means no LM restriction, as the map reads it: the form
+        ' keeps its district, LM and LMs, so a link picked on the map keeps its district and LM.
+        ' Otherwise, when the saved LM differs from the one on fMain, the saved LMs and assessor are
+        ' dropped and the district comes from the table below. An LM not in the table leaves
+        ' tDistrict unchanged.
+        If Mid(UCase(fMain.LabelLM.Text), 1, 3) = "ALL" Then
+        ElseIf Not SelectedLM = fMain.LabelLM.Text Then
             tLM.Text = fMain.LabelLM.Text
             tLMs.Text = "None"
             tAssessor.Text = "None"

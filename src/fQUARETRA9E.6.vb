@@ -124,10 +124,13 @@ Partial Public Class fQUARETRA9E
                 line = reader.ReadLine
             Loop
         End Using
-        ' When the saved LM differs from the main screen, the main screen's LM is used, LMs and
-        ' evaluator reset to "None", and the district is looked up. An unlisted LM leaves the
-        ' district as it was.
-        If SelectedLM <> fMain.LabelLM.Text Then
+        ' A main-screen LM beginning with ALL means no LM restriction, as the map reads it: the form
+        ' keeps its district, LM and LMs, so a link picked on the map keeps its district and LM.
+        ' Otherwise, when the saved LM differs from the main screen, the main screen's LM is used,
+        ' LMs and evaluator reset to "None", and the district is looked up. An unlisted LM leaves
+        ' the district as it was.
+        If Mid(UCase(fMain.LabelLM.Text), 1, 3) = "ALL" Then
+        ElseIf SelectedLM <> fMain.LabelLM.Text Then
             tLM.Text = fMain.LabelLM.Text
             tLMs.Text = "None"
             tAssessor.Text = "None"
