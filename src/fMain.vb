@@ -105,7 +105,16 @@ Public Class fMain
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         If GPSPort Is Nothing Then Exit Sub
-        sGPSBuffer = sGPSBuffer & GPSPort.ReadExisting()
+        Try
+            sGPSBuffer = sGPSBuffer & GPSPort.ReadExisting()
+        Catch ex As IOException
+            ' The receiver went away (cable pulled): close the port and show No Fix as for fix quality 0.
+            GPSPort.Close()
+            GPSPort = Nothing
+            lgpsfix.Text = "No Fix"
+            lgpsfix.BackColor = Color.Red
+            Exit Sub
+        End Try
         Dim n As Integer = InStrRev(sGPSBuffer, vbLf)
         If n = 0 Then Exit Sub
         For Each sLine As String In Split(Mid(sGPSBuffer, 1, n - 1), vbLf)

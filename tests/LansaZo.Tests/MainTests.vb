@@ -99,6 +99,47 @@ Public Class MainTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A pulled receiver cable: the socat end goes away while fMain reads the port.
+    ''' </summary>
+    <Fact>
+    Public Sub GpsPortThatGoesAwayLeavesFMainOpenWithNoFix()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "lansazo-gps-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim a As String = Path.Combine(dir, "A"), b As String = Path.Combine(dir, "B")
+        Dim socat As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("socat", "pty,raw,echo=0,link=" & a & " pty,raw,echo=0,link=" & b) With {.UseShellExecute = False})
+        Try
+            Dim t0 As Date = Now
+            Do Until (File.Exists(a) And File.Exists(b)) OrElse (Now - t0).TotalSeconds > 5
+                Threading.Thread.Sleep(50)
+            Loop
+            Ui.Run(Sub()
+                       Dim f = Ui.Main()
+                       f.tGPSPort.Text = a
+                       f.butGPS.PerformClick()
+                       Using w As New FileStream(b, FileMode.Open, FileAccess.Write)
+                           Send(w, "GPGGA,123518.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,")
+                           Ui.Pump(Function() f.ltyd.Text = "123518.00")
+                           Assert.Equal("Fix", f.lgpsfix.Text)
+                           socat.Kill()
+                           socat.WaitForExit()
+                           Ui.Pump(Function() f.lgpsfix.Text = "No Fix")
+                       End Using
+                       Ui.Pump(Function() False, 1000)
+                       Assert.Contains(f, Application.OpenForms.Cast(Of Form)())
+                       Assert.Equal("No Fix", f.lgpsfix.Text)
+                       Assert.Equal(Color.Red, f.lgpsfix.BackColor)
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       Ui.Main().Timer1.Stop()
+                       Ui.Main().bUseGPS = False
+                   End Sub)
+            If Not socat.HasExited Then socat.Kill()
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DebugSwitchRunsASurveyFormsDistanceWithoutGps()
         Ui.Run(Sub()
