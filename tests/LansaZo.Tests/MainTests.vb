@@ -54,11 +54,11 @@ Public Class MainTests
     End Sub
 
     ''' <summary>
-    ''' A socat pseudo-terminal stands for the receiver's serial line; SerialPort can open it only with
-    ''' stubs/gps/ptyshim.so preloaded, as tests/run.sh does.
+    ''' Runs body on the UI thread with fMain connected by CONNECT GPS to a socat pseudo-terminal
+    ''' that stands for the receiver's serial line, and a writer on its other end. SerialPort can
+    ''' open it only with stubs/gps/ptyshim.so preloaded, as tests/run.sh does.
     ''' </summary>
-    <Fact>
-    Public Sub GpsFillsTheSignedPositionAndKeepsItWithoutFix()
+    Private Shared Sub WithGpsPort(ByVal body As Action(Of LansaZo.fMain, Stream, Diagnostics.Process))
         Assert.Contains("ptyshim", If(Environment.GetEnvironmentVariable("LD_PRELOAD"), ""))
         Dim dir As String = Path.Combine(Path.GetTempPath(), "lansazo-gps-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
@@ -75,60 +75,8 @@ Public Class MainTests
                        f.butGPS.PerformClick()
                        Assert.True(f.bUseGPS)
                        Using w As New FileStream(b, FileMode.Open, FileAccess.Write)
-                           Send(w, "GPGGA,123519.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,")
-                           Ui.Pump(Function() f.ltyd.Text = "123519.00")
-                           Assert.Equal({"-23.9000000", "29.4500000", "1250.0", "123519.00", "Fix"}, {f.llat.Text, f.llon.Text, f.lelev.Text, f.ltyd.Text, f.lgpsfix.Text})
-                           Assert.Equal(Color.Green, f.lgpsfix.BackColor)
-                           Send(w, "GNGGA,123520.00,5130.0000,N,00007.6500,W,2,08,0.9,35.25,M,47.0,M,,")
-                           Ui.Pump(Function() f.ltyd.Text = "123520.00")
-                           Assert.Equal({"51.5000000", "-0.1275000", "35.3"}, {f.llat.Text, f.llon.Text, f.lelev.Text})
-                           Send(w, "GPGGA,123521.00,,,,,0,00,99.9,,M,,M,,")
-                           Ui.Pump(Function() f.lgpsfix.Text = "No Fix")
-                           Assert.Equal(Color.Red, f.lgpsfix.BackColor)
-                           Assert.Equal({"51.5000000", "-0.1275000", "35.3", "123520.00"}, {f.llat.Text, f.llon.Text, f.lelev.Text, f.ltyd.Text})
+                           body(f, w, socat)
                        End Using
-                   End Sub)
-        Finally
-            Ui.Run(Sub()
-                       Ui.Main().Timer1.Stop()
-                       Ui.Main().bUseGPS = False
-                   End Sub)
-            socat.Kill()
-            socat.WaitForExit()
-            Directory.Delete(dir, True)
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' A pulled receiver cable: the socat end goes away while fMain reads the port.
-    ''' </summary>
-    <Fact>
-    Public Sub GpsPortThatGoesAwayLeavesFMainOpenWithNoFix()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "lansazo-gps-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        Dim a As String = Path.Combine(dir, "A"), b As String = Path.Combine(dir, "B")
-        Dim socat As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("socat", "pty,raw,echo=0,link=" & a & " pty,raw,echo=0,link=" & b) With {.UseShellExecute = False})
-        Try
-            Dim t0 As Date = Now
-            Do Until (File.Exists(a) And File.Exists(b)) OrElse (Now - t0).TotalSeconds > 5
-                Threading.Thread.Sleep(50)
-            Loop
-            Ui.Run(Sub()
-                       Dim f = Ui.Main()
-                       f.tGPSPort.Text = a
-                       f.butGPS.PerformClick()
-                       Using w As New FileStream(b, FileMode.Open, FileAccess.Write)
-                           Send(w, "GPGGA,123518.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,")
-                           Ui.Pump(Function() f.ltyd.Text = "123518.00")
-                           Assert.Equal("Fix", f.lgpsfix.Text)
-                           socat.Kill()
-                           socat.WaitForExit()
-                           Ui.Pump(Function() f.lgpsfix.Text = "No Fix")
-                       End Using
-                       Ui.Pump(Function() False, 1000)
-                       Assert.Contains(f, Application.OpenForms.Cast(Of Form)())
-                       Assert.Equal("No Fix", f.lgpsfix.Text)
-                       Assert.Equal(Color.Red, f.lgpsfix.BackColor)
                    End Sub)
         Finally
             Ui.Run(Sub()
@@ -136,8 +84,45 @@ Public Class MainTests
                        Ui.Main().bUseGPS = False
                    End Sub)
             If Not socat.HasExited Then socat.Kill()
+            socat.WaitForExit()
             Directory.Delete(dir, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub GpsFillsTheSignedPositionAndKeepsItWithoutFix()
+        WithGpsPort(Sub(f, w, socat)
+                        Send(w, "GPGGA,123519.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,")
+                        Ui.Pump(Function() f.ltyd.Text = "123519.00")
+                        Assert.Equal({"-23.9000000", "29.4500000", "1250.0", "123519.00", "Fix"}, {f.llat.Text, f.llon.Text, f.lelev.Text, f.ltyd.Text, f.lgpsfix.Text})
+                        Assert.Equal(Color.Green, f.lgpsfix.BackColor)
+                        Send(w, "GNGGA,123520.00,5130.0000,N,00007.6500,W,2,08,0.9,35.25,M,47.0,M,,")
+                        Ui.Pump(Function() f.ltyd.Text = "123520.00")
+                        Assert.Equal({"51.5000000", "-0.1275000", "35.3"}, {f.llat.Text, f.llon.Text, f.lelev.Text})
+                        Send(w, "GPGGA,123521.00,,,,,0,00,99.9,,M,,M,,")
+                        Ui.Pump(Function() f.lgpsfix.Text = "No Fix")
+                        Assert.Equal(Color.Red, f.lgpsfix.BackColor)
+                        Assert.Equal({"51.5000000", "-0.1275000", "35.3", "123520.00"}, {f.llat.Text, f.llon.Text, f.lelev.Text, f.ltyd.Text})
+                    End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A pulled receiver cable: the socat end goes away while fMain reads the port.
+    ''' </summary>
+    <Fact>
+    Public Sub GpsPortThatGoesAwayLeavesFMainOpenWithNoFix()
+        WithGpsPort(Sub(f, w, socat)
+                        Send(w, "GPGGA,123518.00,2354.0000,S,02927.0000,E,1,08,0.9,1250.0,M,25.0,M,,")
+                        Ui.Pump(Function() f.ltyd.Text = "123518.00")
+                        Assert.Equal("Fix", f.lgpsfix.Text)
+                        socat.Kill()
+                        socat.WaitForExit()
+                        Ui.Pump(Function() f.lgpsfix.Text = "No Fix")
+                        Ui.Pump(Function() False, 1000)
+                        Assert.Contains(f, Application.OpenForms.Cast(Of Form)())
+                        Assert.Equal("No Fix", f.lgpsfix.Text)
+                        Assert.Equal(Color.Red, f.lgpsfix.BackColor)
+                    End Sub)
     End Sub
 
     <Fact>

@@ -122,7 +122,7 @@ Public Class MapTests
         Assert.Equal(expected.ToArgb(), actual.ToArgb())
     End Sub
 
-    Private Shared Sub PickFromList(ByVal g As fMainGUI, ByVal name As String)
+    Friend Shared Sub PickFromList(ByVal g As fMainGUI, ByVal name As String)
         g.butSelectLink.PerformClick()
         g.ListLinks.SelectedIndex = g.ListLinks.Items.Cast(Of Object).ToList().FindIndex(Function(i) CStr(i).StartsWith(name & vbTab))
     End Sub
