@@ -345,7 +345,7 @@ Partial Public Class fBlock
         If tattentionother.Text = "Enter any relevant information about road attention here" Then
             ' Only the placeholder text is cleared; text the user has typed is kept.
             tattentionother.Text = ""
-            tRoadNo.ForeColor = Color.DarkBlue
+            tattentionother.ForeColor = Color.Black
         End If
 
     End Sub
