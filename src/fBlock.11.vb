@@ -398,8 +398,8 @@ Partial Public Class fBlock
         pngname = Replace(jpgname, ".jpg", ".png")
 
         If fMain.VideoSourcePlayer1.IsRunning Then
-            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, ImageFormat.Bmp)
-            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, ImageFormat.Png)
+            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & bmpfullname, ImageFormat.Bmp)
+            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & pngname, ImageFormat.Png)
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, fMain.jpgEncoder, fMain.myEncoderParameters)
         End If
 
