@@ -189,10 +189,11 @@ Partial Public Class fBlock
                 Do While MyReadFS.Peek() <> -1
                     sStatusLine = MyReadFS.ReadLine()
                     sParsing = Split(sansSpace(sStatusLine), ",")
+                    If UBound(sParsing) < 8 Then Continue Do
 
-                    ' A status line needs at least eight comma-separated fields, because And
-                    ' evaluates all four tests. Field 4 is the survey type, 7 the state, 2 the
-                    ' village, 3 the link, and 8 the village unit used as the data subfolder.
+                    ' Lines with fewer than nine comma-separated fields, blank ones included, are
+                    ' skipped. Field 4 is the survey type, 7 the state, 2 the village, 3 the link,
+                    ' and 8 the village unit used as the data subfolder.
                     If (Trim(sParsing(4)) = "TMHBP") And (Trim(sParsing(7)) = "DONE") _
                         And (Trim(sParsing(2)) = sansSpace(tVillageName.Text)) And (Trim(sParsing(3)) = sansSpace(tLink.Text)) Then
                         bAlreadyTreated = True
@@ -212,6 +213,7 @@ Partial Public Class fBlock
                     Do While MyReadFS.Peek() <> -1
                         sStatusLine = MyReadFS.ReadLine()
                         sParsing = Split(sansSpace(sStatusLine), ",")
+                        If UBound(sParsing) < 8 Then Continue Do
 
                         If (Trim(sParsing(4)) = "TMHBP") And (Trim(sParsing(7)) = "PART") _
                             And (Trim(sParsing(2)) = sansSpace(tVillageName.Text)) And (Trim(sParsing(3)) = sansSpace(tLink.Text)) Then
