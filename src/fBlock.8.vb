@@ -118,7 +118,7 @@ Partial Public Class fBlock
         If tRoadWidth.Text = "" Then
             tRoadWidth.Text = roadwidth + "  (M)"
         Else
-            roadwidth = tRoadWidth.Text
+            roadwidth = tRoadWidth.Text.Replace("  (M)", "")
             tRoadWidth.Text = (roadwidth + "  (M)")
         End If
     End Sub
@@ -130,7 +130,7 @@ Partial Public Class fBlock
         If tShoulderWidth.Text = "" Then
             tShoulderWidth.Text = shoulderwidth + "  (M)"
         Else
-            shoulderwidth = tShoulderWidth.Text
+            shoulderwidth = tShoulderWidth.Text.Replace("  (M)", "")
             tShoulderWidth.Text = (shoulderwidth + "  (M)")
         End If
     End Sub
