@@ -25,11 +25,11 @@ Partial Public Class fMainGUI
         ' Placeholder text until coordinates arrive. Which message shows depends only on the GPS
         ' setting passed in from fMain.
         If bUseGPS Then
-            labGPSLat.Text = "shp not imported"
-            labGPSLon.Text = "shp not imported"
-        Else
             labGPSLat.Text = "GPS not connected"
             labGPSLon.Text = "GPS not connected"
+        Else
+            labGPSLat.Text = "shp not imported"
+            labGPSLon.Text = "shp not imported"
         End If
 
 
