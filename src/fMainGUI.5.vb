@@ -416,7 +416,7 @@ NextLoop:
                 Else
                     mg.DrawLine(PathGREEN1, xs, ys, x, y) ' Moved to old area
                     If (xs = 0) Or (ys = 0) Or (x = 0) Or (y = 0) Then
-                        MsgBox("6")
+                        System.Diagnostics.Debug.WriteLine("6")
                     End If
                 End If
                 xs = x
