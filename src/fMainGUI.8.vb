@@ -146,11 +146,13 @@ Partial Public Class fMainGUI
                     n = i
                 End If
             Next
-            nSelectedLink = n
+            If n > 0 Then
+                nSelectedLink = n
 
 
-            LSelectedLink.Text = gps_Link(Links(nSelectedLink, 0))
-            LSelectedPlace.Text = Links_Villages(nSelectedLink)
+                LSelectedLink.Text = gps_Link(Links(nSelectedLink, 0))
+                LSelectedPlace.Text = Links_Villages(nSelectedLink)
+            End If
 
             drawgps(0)
             '    deselect picklink button
@@ -348,14 +350,16 @@ Partial Public Class fMainGUI
         BitBlt(resultHdc, rect.X, rect.Y, rect.Width, rect.Height, _
         srcHdc, 0, 0, 13369376) ' SRCCOPY
 
+        g.ReleaseHdc(srcHdc)
+        resultG.ReleaseHdc(resultHdc)
+
         ' create and return the new bitmap
         Dim B As Bitmap = CType(result.Clone(), Bitmap)
 
-        g.ReleaseHdc(srcHdc)
-        resultG.ReleaseHdc(resultHdc)
         g.Dispose()
         resultG.Dispose()
         resultG.Dispose()
+        result.Dispose()
         Return B
 
     End Function
