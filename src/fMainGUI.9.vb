@@ -208,8 +208,8 @@ Partial Public Class fMainGUI
             Dim kName As String
             ' Places(n, 0) and Places(n, 1) are the first and last index of this place's points in
             ' Places_Lat and Places_Lon.
-            i = Places(iUID, 0)
-            j = Places(iUID, 1)
+            i = Places(nSelectedPlace, 0)
+            j = Places(nSelectedPlace, 1)
             kName = Places_Name(i)
             Dim minLat As Double
             Dim maxLat As Double
@@ -351,9 +351,9 @@ Partial Public Class fMainGUI
         End If
         tShpDirectory.Text = Application.StartupPath
 
-        sShapeFile = tShpDirectory.Text + "\Shapes\" + labshpLinks.Text + ".shp"
-
         UpdateshpFileNames()
+
+        sShapeFile = tShpDirectory.Text + "\Shapes\" + labshpLinks.Text + ".shp"
 
 
         getCurrentDistrictandLM()
@@ -364,7 +364,9 @@ Partial Public Class fMainGUI
         bProgramstarted = True
         bDoneLoading = True
         butFit_Click(sender, e)
+        Dim sPrefLM As String = cmboLM.Text
         cmboDistrict_SelectedIndexChanged(sender, e)
+        If cmboLM.Items.Contains(sPrefLM) Then cmboLM.Text = sPrefLM
     End Sub
 
     Private Sub butNewLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butNewLink.Click
@@ -733,7 +735,7 @@ Partial Public Class fMainGUI
             sdate = Now.Year & "-" & Now.Month.ToString("00") & "-" & Now.Day.ToString("00")
             ' This row stops after the date with a trailing comma, giving 10 fields. When it is
             ' read again it is padded to 16 like any short row.
-            sText = tCurrentDistrict1.Text & "," & tCurrentLM1.Text & "," & LSelectedPlace.Text & "," & _
+            sText = tCurrentDistrict1.Text & "," & tCurrentLM1.Text & "," & tnaVillage.Text & "," & _
                 tNARoad.Text & "_" & tNALink.Text & "," & quaretra & "," & "0.000" & "," & _
                 "0.100" & "," & status & "," & sdate & "," 'We will not be storing GPS for NA files
             sw.WriteLine(sText)
