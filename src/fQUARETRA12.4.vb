@@ -97,6 +97,11 @@ Partial Public Class fQUARETRA12
             fErrorNotComplete.ListBox1.Items.Add("End description Missing")
         End If
 
+        If btctype1 = False Then
+            ietsfalse = True
+            fErrorNotComplete.ListBox1.Items.Add("Type Missing")
+        End If
+
 
 
         ' Only the first character is tested, so "3 - Fair" passes as 3. General Performance must
