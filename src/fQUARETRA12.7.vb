@@ -12,7 +12,7 @@ Partial Public Class fQUARETRA12
         Dim sName As String = "Link_0000.000.jpg"
         Dim sName2 As String = "Link_0000.000.bmp"
         Dim sName3 As String = "Link_0000.000.png"
-        Dim nameval As Single = 0
+        Dim nameval As Double = 0
 
         dirstr = dirstr & Trim(tLink.Text)
 
@@ -54,13 +54,13 @@ Partial Public Class fQUARETRA12
         sName3 = Replace(sName, ".jpg", ".png")
 
         If fMain.VideoSourcePlayer1.IsRunning Then
-            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(dirstr & sName, Imaging.ImageFormat.Bmp)
-            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(dirstr & sName, Imaging.ImageFormat.Png)
+            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(dirstr & sName2, Imaging.ImageFormat.Bmp)
+            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(dirstr & sName3, Imaging.ImageFormat.Png)
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(dirstr & sName, fMain.jpgEncoder, fMain.myEncoderParameters)
 
-        End If
+            tStatus.Text = "Captured Image to : " & dirstr & sName
 
-        tStatus.Text = "Captured Image to : " & dirstr & sName
+        End If
 
     End Sub
 
