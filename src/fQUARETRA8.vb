@@ -10,7 +10,8 @@ Public Class fQUARETRA8
     ''' <summary>
     ''' Dimensions are minute 1-12, 15-second slot 1-4 and column 0-24. Column 0 is the "used" flag.
     ''' Columns 1-24 are the counts, taken four classes (LV, HV, Bus, MBus) at a time for FL, FF,
-    ''' FR, BL, BF and BR, in the same order as the report header.
+    ''' FR, BL, BF and BR, in the same order as the report header. Minute 0, slot 4 takes the counts
+    ''' made before the window starts; the report leaves it out.
     ''' </summary>
     Dim DataMatrix(13, 5, 25) As Long
     ''' <summary>
@@ -365,17 +366,23 @@ Public Class fQUARETRA8
         locSec = Val(Now.Second.ToString)
 
         ' For example, at 11:20:37 with startMinute 15, CurMin is 6. Before the start minute
-        ' CurMin is 0 or less. Only the minute is compared; the hour is not part of the test.
-        CurMin = (Min - startMinute) + 1
+        ' CurMin is 0 or less. The hour is counted too, so other hours fall outside 1-12.
+        CurMin = (Hour - startHour) * 60 + (Min - startMinute) + 1
         ' Seconds 0-14 give slot 1 and seconds 45-59 give slot 4. For 37 seconds, Int(37/15) + 1 =
         ' 3.
         CurSec = Int(locSec / 15) + 1
         ' For example, "11:20:37   =  6,3".
         tCurTime.Text = Now.Hour.ToString + ":" + Now.Minute.ToString + ":" + Now.Second.ToString + "   =  " + CStr(CurMin) + "," + CStr(CurSec)
 
-        If CurMin >= 1 And CurMin <= 12 Then
+        If (CurMin >= 1 And CurMin <= 12) Or (CurMin = 13 And CurSec = 1) Then
             ' Guards against seconds values outside 0-59, which would give slot 5.
             If CurSec >= 1 And CurSec <= 4 Then
+                ' The first tick of a slot stores the slot that has just ended.
+                CurSec = CurSec - 1
+                If CurSec = 0 Then
+                    CurSec = 4
+                    CurMin = CurMin - 1
+                End If
                 ' Once set, the flag is only cleared again by fQUARETRA8_Load. A slot is therefore
                 ' never written twice while the form is open, even in later hours.
                 If DataMatrix(CurMin, CurSec, 0) = 0 Then
