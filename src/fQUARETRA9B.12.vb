@@ -33,7 +33,7 @@ Partial Public Class fQUARETRA9B
         ' clicks.
         If tAttentionOther.Text = "Enter any relevant information about road attention here" Then
             tAttentionOther.Text = ""
-            tRoadNo.ForeColor = Color.DarkBlue
+            tAttentionOther.ForeColor = Color.Black
         End If
     End Sub
     Private Sub tattentionother_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -164,7 +164,7 @@ Partial Public Class fQUARETRA9B
     End Sub
 
     Private Sub HELPButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click, Button17.Click, _
-        Button16.Click, Button9.Click, Button8.Click, Button7.Click, Button6.Click, Button12.Click, Button30.Click, Button28.Click, _
+        Button16.Click, Button9.Click, Button8.Click, Button7.Click, Button6.Click, Button12.Click, Button30.Click, Button29.Click, Button28.Click, _
         Button27.Click, Button26.Click, Button35.Click, Button34.Click, Button33.Click, Button32.Click, Button31.Click, Button25.Click, _
         Button24.Click, Button23.Click, Button22.Click, Button21.Click, Button3.Click, Button37.Click, Button36.Click, Button20.Click, _
         Button19.Click, Button18.Click, Button15.Click, Button14.Click, Button13.Click, Button11.Click, Button10.Click
