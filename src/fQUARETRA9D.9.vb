@@ -328,6 +328,7 @@ Partial Public Class fQUARETRA9D
         roadpart = Split(ccRoadList.Text, " ")
 
         If roadpart(0) = "" Then Exit Sub
+        If UBound(roadpart) < 1 Then Exit Sub
 
         tStartkm.Text = roadpart(1)
 
