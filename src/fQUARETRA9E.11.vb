@@ -96,6 +96,8 @@ Partial Public Class fQUARETRA9E
             ' value.
             tTexture = ""
             tVoids = ""
+            ttRoadType = ""
+            tMoist = ""
             tALActive = ""
             tRouteClass = ""
             tTraffic = ""
@@ -298,6 +300,10 @@ Partial Public Class fQUARETRA9E
                 tSAProblem = ""
                 tDOProblem = ""
                 tDSProblem = ""
+                tTrafficibility = ""
+                tSafety = ""
+                tDrainageOn = ""
+                tDrainageSide = ""
 
 
 
@@ -544,8 +550,10 @@ Partial Public Class fQUARETRA9E
 
                 srCSV = New StreamReader(aFileToEmptyRenameToTemp)
                 swCSV = New StreamWriter(aFileForNewTextFile)
+                Try
                 While srCSV.Peek <> -1
                     aLine = srCSV.ReadLine()
+                    If Trim(aLine) = "" Then Continue While
                     Parse = Split(sansSpace(aLine), ",")
                     If Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
                        Trim(Parse(1)) = sansSpace(tLM.Text) And _
@@ -562,8 +570,10 @@ Partial Public Class fQUARETRA9E
                 swCSV.WriteLine(aLine)
 
 
-                srCSV.Close()
-                swCSV.Close()
+                Finally
+                    srCSV.Close()
+                    swCSV.Close()
+                End Try
             End If
 
 ' Both status paths meet here, and the distance counters are zeroed whatever the save status was.
