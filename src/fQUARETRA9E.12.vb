@@ -15,7 +15,7 @@ Partial Public Class fQUARETRA9E
         ' wiped by a click.
         If (Me.tAttentionOther.Text = "Enter any relevant information about road attention here") Then
             Me.tAttentionOther.Text = ""
-            Me.tRoadNo.ForeColor = Color.DarkBlue
+            Me.tAttentionOther.ForeColor = Color.Black
         End If
     End Sub
 
@@ -262,7 +262,7 @@ Partial Public Class fQUARETRA9E
         Dim auparts() As String
         auparts = Split(ccRoadList.Text, " ")
         ' Empty text splits into one empty field, so this exits before reading the start km.
-        If auparts(0) = "" Then
+        If auparts(0) = "" Or UBound(auparts) < 1 Then
             Exit Sub
         End If
 
