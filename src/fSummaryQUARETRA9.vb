@@ -99,7 +99,7 @@ Public Class fSummaryQUARETRA9
                 Next
             End If
         Catch ex As UnauthorizedAccessException
-            parentNode.Nodes.Add(folder & ": Access Denied")
+            parentNode.Nodes.Add(dir & ": Access Denied")
         End Try
         ' DoEvents lets the form repaint during long scans. The buttons stay clickable meanwhile.
         System.Windows.Forms.Application.DoEvents()
@@ -113,6 +113,8 @@ Public Class fSummaryQUARETRA9
         Drivelist = My.Computer.FileSystem.Drives
         Dim fname As String
         fname = Me.tMainPath.Text  'c:\TS etc
+        Me.TreeView1.Nodes.Clear()
+        Me.ListFolders.Items.Clear()
         Me.TreeView1.Nodes.Add(fname)
         PopulateTreeView(fname, Me.TreeView1.Nodes(0))
         Beep()
@@ -436,6 +438,7 @@ Public Class fSummaryQUARETRA9
             status_startkm = False
             status_QUARETRA = False
             status_DM = False
+            rdbyte = 0
             ' Ratings start at 5, so a rating missing from the log counts as the worst value in
             ' the QUARETRA12 score.
             gravel_quantity = 5
