@@ -170,6 +170,22 @@ Public Class MapTests
                End Sub)
     End Sub
 
+    ''' <summary>Slip: the first setup tick put the LM box back to the district's first LM.</summary>
+    <Fact>
+    Public Sub OpensWithTheSurveyFormsLMWhenItIsNotTheFirst()
+        Ui.Run(Sub()
+                   Dim m = Prepare("QUARETRA9D")
+                   File.WriteAllLines(Path.Combine(m.Folder, "WATERBERG-Villages.txt"), {"WATERBERG-LEPHALALE-Shongoane", m.Entry})
+                   Dim g = Map()
+                   g.Show()
+                   WaitFor(Function() Not g.Timer1.Enabled)
+                   g.butSetup.PerformClick()
+                   Assert.Equal(m.Entry & "-LINKS", g.labshpLinks.Text)
+                   g.butCloseSetupBox.PerformClick()
+                   Assert.Equal(m.Entry, g.labLMs.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub ReadDrawsLinksRoadsBordersAndPlaces()
         Ui.Run(Sub()
@@ -278,6 +294,20 @@ Public Class MapTests
                    Dim mid = LatLonAt(g, g.PicGPS.Width \ 2, g.PicGPS.Height \ 2)
                    Assert.Equal(-23.65, mid(0), 3)
                    Assert.Equal(27.72, mid(1), 3)
+               End Sub)
+    End Sub
+
+    ''' <summary>Slip: a click in link pick mode with no links read indexed link -1 and threw.</summary>
+    <Fact>
+    Public Sub SelectLinkClickWithNoLinksKeepsNoLinkSelected()
+        Ui.Run(Sub()
+                   Dim g = Open("QUARETRA12")
+                   MapData.WriteLinksBin(MapData.Write().LinksBin, New List(Of MapLink))
+                   g.butRedraw.PerformClick()
+                   g.butSelectLink.PerformClick()
+                   Click(g, New Point(400, 400))
+                   Assert.Equal("No Link Selected", g.LSelectedLink.Text)
+                   Assert.False(g.ListLinks.Visible)
                End Sub)
     End Sub
 
