@@ -574,7 +574,7 @@ Partial Public Class fQUARETRA9D
     Private Sub tattentionother_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tAttentionOther.MouseClick
         If tAttentionOther.Text = "Enter any relevant information about road attention here" Then
             tAttentionOther.Text = ""
-            tAttentionOther.ForeColor = Color.DarkBlue
+            tAttentionOther.ForeColor = Color.Black
         End If
     End Sub
 
