@@ -332,9 +332,9 @@ Partial Public Class fQUARETRA9B
     Private Sub cRoadList_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ccRoadList.TextChanged
         Dim st(3) As String
         st = Split(ccRoadList.Text, " ")
-        ' An empty first field means no entry is shown. Otherwise the text needs at least two
-        ' space-separated fields for the start km.
+        ' An empty first field means no entry is shown, and a single field has no start km.
         If st(0) = "" Then Exit Sub
+        If UBound(st) < 1 Then Exit Sub
         tStartkm.Text = st(1)
     End Sub
 
