@@ -488,6 +488,7 @@ Partial Public Class fQUARETRA9E
                 srRCSV = New StreamReader(aFileToEmptyRenameToTemp)
                 swRCSV = New StreamWriter(aFileForNewTextFile)
                 ' Blank lines are dropped from StatusNewA.txt rather than copied.
+                Try
                 While srRCSV.Peek <> -1
                     aLine1 = srRCSV.ReadLine()
                     If Trim(aLine1) = "" Then Continue While
@@ -521,8 +522,10 @@ Partial Public Class fQUARETRA9E
                 End If
 
 
-                srRCSV.Close()
-                swRCSV.Close()
+                Finally
+                    srRCSV.Close()
+                    swRCSV.Close()
+                End Try
             End If
             ' When the link already has a row in StatusNewA.txt, StatusA.txt is left untouched.
             If FoundRecord = True Then GoTo SkipNewDoneStuff
