@@ -439,6 +439,21 @@ Public Class Q9ETests
                End Sub)
     End Sub
 
+    ''' <summary>Fails if a blank line in StatusA.txt stops the save or loses the other rows.</summary>
+    <Fact>
+    Public Sub BlankLineInTheStatusListDoesNotStopTheSave()
+        Ui.Run(Sub()
+                   Dim f = Open9E()
+                   Dim road = SetMap("BLK", 1, 2)
+                   File.AppendAllLines(Startup("StatusA.txt"), {"CAPRICORN,POLOKWANE," & Village & "," & road & "_009,QUARETRA9E,0.000,0.100,DONE,2024-01-01", ""})
+                   PickLink(f, road & "_001")
+                   SaveDone(f)
+                   Assert.EndsWith(",DONE," & Format(Now, "yyyy-MM-dd"), StatusRows(road & "_001").Single())
+                   Assert.Single(StatusRows(road & "_009"))
+                   Assert.Equal(road & "_002", f.tLink.Text)
+               End Sub)
+    End Sub
+
     ''' <summary>Removes this run's saved files, photos and status rows.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(AddressOf CleanUp)
