@@ -690,7 +690,7 @@ foundtheLink:
 
     End Sub
 
-    Private Function makejpgname(ByVal slink As String, x As Single) As String
+    Private Function makejpgname(ByVal slink As String, x As Double) As String
         Dim sdist As String
 
         makejpgname = "Link_0000.000.jpg"
