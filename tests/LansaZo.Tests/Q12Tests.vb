@@ -328,6 +328,20 @@ Public Class Q12Tests
     End Sub
 
     <Fact>
+    Public Sub SaveWithoutTypeListsIt()
+        Ui.Run(Sub()
+                   Dim q = Open("Q12Y")
+                   PickLink(q, "Q12Y_010")
+                   Answer(q, "1.500")
+                   q.ctype1.SelectedIndex = -1
+                   Dim listed = Save(q, part:=False)
+                   Done()
+                   Assert.Equal({"Type Missing"}, listed)
+                   Assert.False(File.Exists(Path.Combine(DataDir(), "Q12Y#010#QUARETRA12#_DONE.txt")))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CompleteSaveIsDoneAndMovesToTheNextLink()
         Ui.Run(Sub()
                    Dim q = Open("Q12D")
@@ -390,6 +404,38 @@ Public Class Q12Tests
                        Using img = Image.FromFile(jpg)
                            Assert.True(img.Width > 0)
                        End Using
+                   Finally
+                       Done()
+                       m.cbCamera.Checked = False
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' PHOTO where a photo is already taken (here at 32768 km, which the label shows) names the
+    ''' new one 0.001 further on and keeps its bmp and png beside it. If the name never moves, the
+    ''' taken file is removed after 5 s so that the test ends.
+    ''' </summary>
+    <Fact>
+    Public Sub PhotoWhereOneIsTakenIsNamedFurtherOnWithItsBmpAndPng()
+        Ui.Run(Sub()
+                   Dim m = Ui.Main()
+                   m.cbCamera.Checked = True
+                   Try
+                       Dim q = Open("Q12P")
+                       PickLink(q, "Q12P_010")
+                       Pump(3000, Function() m.VideoSourcePlayer1.IsRunning AndAlso m.VideoSourcePlayer1.GetCurrentVideoFrame() IsNot Nothing)
+                       Dim dir = Path.Combine(DataDir(), "Video", "Front", "Q12P_010")
+                       Directory.CreateDirectory(dir)
+                       Dim taken = Path.Combine(dir, "Q12P_010_32768.000.jpg")
+                       File.WriteAllText(taken, "")
+                       q.ltotalafstand.Text = "32768.000"
+                       Using New System.Threading.Timer(Sub(o) File.Delete(taken), Nothing, 5000, Timeout.Infinite)
+                           q.ButPhoto.PerformClick()
+                       End Using
+                       For Each ext In {".jpg", ".bmp", ".png"}
+                           Assert.True(File.Exists(Path.Combine(dir, "Q12P_010_32768.001" & ext)), ext)
+                       Next
                    Finally
                        Done()
                        m.cbCamera.Checked = False
