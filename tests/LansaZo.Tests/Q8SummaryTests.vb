@@ -189,4 +189,34 @@ Public Class Q8SummaryTests
                    End Try
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A second tree build lists each folder once, and a log without a VCI, read after logs with
+    ''' one, is banded as the worst condition, as the first log read would be.
+    ''' </summary>
+    <Fact>
+    Public Sub SummaryQuaretra9CountsEachFileOnceAndBandsALogWithoutVciAsWorst()
+        Ui.Run(Sub()
+                   Dim root = WriteSurveyTree()
+                   Dim late = Path.Combine(root, "data", "2026-12-01", "late")
+                   Directory.CreateDirectory(late)
+                   File.WriteAllLines(Path.Combine(late, "R12#050#QUARETRA9D#_DONE.txt"), {"Local Municipality=THULAMELA", "Start km=0.000", "End km=1.000"})
+                   Ui.Main().butSummary9.PerformClick()
+                   Dim s = LansaZo.My.MyProject.Forms.fSummaryQUARETRA9
+                   Try
+                       s.tMainPath.Text = root
+                       s.butGetTreeStructure.PerformClick()
+                       s.butGetTreeStructure.PerformClick()
+                       s.butGo.PerformClick()
+                       Assert.Equal(4, s.ListFiles.Items.Count)
+                       s.ButSummary.PerformClick()
+                       Dim rows = s.List1.Items.Cast(Of String)().ToList()
+                       Assert.Contains("MAKHADO  0.000  2.500  0.000", rows)
+                       Dim q9 = rows.IndexOf("QUARETRA9")
+                       Assert.Equal("THULAMELA  0.000  0.000  0.000  0.000  1.000", rows(q9 + 5))
+                   Finally
+                       s.Close()
+                   End Try
+               End Sub)
+    End Sub
 End Class
