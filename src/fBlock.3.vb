@@ -363,9 +363,9 @@ Partial Public Class fBlock
                 Do While ReadFile.Peek <> -1
                     s = ReadFile.ReadLine
                     filesarray = Split(sansSpace(s), ",")
-                    ' Every line needs at least eight comma fields, since And evaluates every test
-                    ' and reads field 7 before anything matches; a matching line also needs field
-                    ' 8, the data subfolder.
+                    If UBound(filesarray) < 8 Then Continue Do
+                    ' Lines with fewer than nine comma fields, blank ones included, are skipped;
+                    ' field 8 is the data subfolder.
                     If Trim(filesarray(4)) = "TMHBP" And Trim(filesarray(7)) = "DONE" And Trim(filesarray(2)) = sansSpace(tVillageName.Text) And Trim(filesarray(3)) = sansSpace(tLink.Text) Then
                         b = True
                         betaling = filesarray(8)
@@ -380,6 +380,7 @@ Partial Public Class fBlock
                     Do While ReadFile.Peek <> -1
                         s = ReadFile.ReadLine
                         filesarray = Split(sansSpace(s), ",")
+                        If UBound(filesarray) < 8 Then Continue Do
                         If Trim(filesarray(4)) = "TMHBP" And Trim(filesarray(7)) = "PART" And Trim(filesarray(2)) = sansSpace(tVillageName.Text) And Trim(filesarray(3)) = sansSpace(tLink.Text) Then
                             b = True
                             betaling = filesarray(8)
