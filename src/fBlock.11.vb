@@ -270,14 +270,15 @@ Partial Public Class fBlock
         Dim basedir As String = ""
         Dim tPartFull As String = ""
 
-        ' Columns used: 2 village, 3 link, 4 survey type, 7 status, 8 folder. Every line must have
-        ' at least nine fields. Both sides are compared after sansSpace, so embedded spaces are
-        ' ignored.
+        ' Columns used: 2 village, 3 link, 4 survey type, 7 status, 8 folder. Lines with fewer
+        ' than nine fields, blank ones included, are skipped. Both sides are compared after
+        ' sansSpace, so embedded spaces are ignored.
         If System.IO.File.Exists(fn) Then
             Using reader As IO.StreamReader = New IO.StreamReader(fn)
                 Do While reader.Peek <> -1
                     status = reader.ReadLine()
                     contents = Split(sansSpace(status), ",")
+                    If UBound(contents) < 8 Then Continue Do
                     If Trim(contents(4)) = "TMHBP" And Trim(contents(7)) = "DONE" And Trim(contents(2)) = sansSpace(tVillageName.Text) And Trim(contents(3)) = sansSpace(tLink.Text) Then
                         bhasfile = True
                         sInventoryFolder = contents(8)
@@ -292,6 +293,7 @@ Partial Public Class fBlock
                     Do While reader.Peek <> -1
                         status = reader.ReadLine()
                         contents = Split(sansSpace(status), ",")
+                        If UBound(contents) < 8 Then Continue Do
                         If Trim(contents(4)) = "TMHBP" And Trim(contents(7)) = "PART" And Trim(contents(2)) = sansSpace(tVillageName.Text) And Trim(contents(3)) = sansSpace(tLink.Text) Then
                             bhasfile = True
                             sInventoryFolder = contents(8)
