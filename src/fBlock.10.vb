@@ -249,10 +249,12 @@ Partial Public Class fBlock
                     Dim v11() As String
 
                     v11 = Split(sansSpace(v7), ",")
-                    ' Every line here, the header included, must split into at least four
-                    ' comma fields. The header row is kept unless its first four fields equal
-                    ' the current district, municipality, village and link, spaces stripped.
-                    If Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text) Then
+                    ' Lines of fewer than four comma fields, blank ones included, are kept as
+                    ' they are. The header row is kept unless its first four fields equal the
+                    ' current district, municipality, village and link, spaces stripped.
+                    If UBound(v11) < 3 Then
+                        sw2.WriteLine(v7)
+                    ElseIf Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text) Then
                         ' this is the entry we need to replace
                         vFound = True
                     Else
