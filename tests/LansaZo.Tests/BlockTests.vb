@@ -468,4 +468,55 @@ Public Class BlockTests
             If before Is Nothing Then File.Delete(fn) Else File.WriteAllLines(fn, before)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A blank line in StatusA.txt stops neither the map pick, NEXT, PREV nor SAVE, and SAVE keeps
+    ''' the line.
+    ''' </summary>
+    <Fact>
+    Public Sub BlankStatusLineIsPassedOver()
+        Dim fn = Path.Combine(Application.StartupPath, "StatusA.txt")
+        Dim before As String() = If(File.Exists(fn), File.ReadAllLines(fn), Nothing)
+        Try
+            File.AppendAllLines(fn, {""})
+            Ui.Run(Sub()
+                       Dim b = OpenBlock()
+                       Try
+                           Dim r = NewRoad()
+                           PickOnMap(b, {r & "_001", r & "_002"}, 1, "Ga Molepo")
+                           b.ButNextLink.PerformClick()
+                           Assert.Equal(r & "_002", b.tLink.Text)
+                           b.ButPrevLink.PerformClick()
+                           Assert.Equal(r & "_001", b.tLink.Text)
+                           Save(b, Function(d) d.butPart)
+                           Assert.Single(StatusRows(r & "_001"))
+                           Assert.Contains("", File.ReadAllLines(fn))
+                       Finally
+                           b.Close()
+                       End Try
+                   End Sub)
+        Finally
+            If before Is Nothing Then File.Delete(fn) Else File.WriteAllLines(fn, before)
+        End Try
+    End Sub
+
+    ''' <summary>Tabbing through a width box that shows its unit keeps one "  (M)" and the bare figure.</summary>
+    <Fact>
+    Public Sub WidthBoxesKeepOneUnitWhenTabbedThrough()
+        Ui.Run(Sub()
+                   Dim b = OpenBlock()
+                   Try
+                       For Each t In {b.tRoadWidth, b.tShoulderWidth}
+                           t.Text = "6.5"
+                           Raise(t, "OnLeave", EventArgs.Empty)
+                           Raise(t, "OnLeave", EventArgs.Empty)
+                           Assert.Equal("6.5  (M)", t.Text)
+                       Next
+                       Assert.Equal("6.5", b.roadwidth)
+                       Assert.Equal("6.5", b.shoulderwidth)
+                   Finally
+                       b.Close()
+                   End Try
+               End Sub)
+    End Sub
 End Class
