@@ -34,6 +34,43 @@ Public Class Q8SummaryTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' With the window set to start at this minute, the running timer stores nothing while the
+    ''' start hour is another hour, and a 15-second row holds the counts made in its own 15 seconds.
+    ''' </summary>
+    <Fact>
+    Public Sub TrafficCountRowHoldsItsOwnFifteenSecondsInTheStartHourOnly()
+        Ui.Run(Sub()
+                   LansaZo.My.MyProject.Forms.fQUARETRA8 = Nothing
+                   Dim q8 = OpenCount()
+                   Dim setStart = Sub(h As Integer, m As Integer)
+                                      GetType(LansaZo.fQUARETRA8).GetField("startHour", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(q8, h)
+                                      GetType(LansaZo.fQUARETRA8).GetField("startMinute", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(q8, m)
+                                  End Sub
+                   Try
+                       q8.rbFL.Checked = True
+                       Ui.Pump(Function() Now.Second Mod 15 <= 8, 8000)
+                       Dim t0 As Date = Now
+                       Dim slot As Integer = t0.Second \ 15 + 1
+                       setStart(t0.Hour + 1, t0.Minute)
+                       q8.butReset.PerformClick()
+                       Click(q8.PicLV)
+                       Ui.Pump(Function() False, 1500)
+                       Assert.Equal("1", q8.tLV_FL.Text)
+                       setStart(t0.Hour, t0.Minute)
+                       Ui.Pump(Function() q8.tLV_FL.Text = "0", 1500)
+                       Click(q8.PicLV)
+                       Click(q8.PicLV)
+                       Ui.Pump(Function() Now.Second \ 15 + 1 <> slot, 16000)
+                       Ui.Pump(Function() False, 1500)
+                       Dim row() As String = Split(CStr(q8.ListReport.Items(1 + slot)), Chr(9))
+                       Assert.Equal({"1", "2"}, {row(1), row(2)})
+                   Finally
+                       LansaZo.My.MyProject.Forms.fQUARETRA8 = Nothing
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TrafficCountGpsFillsTheGpsBoxOrSaysTheUnitIsNotConnected()
         Ui.Run(Sub()
