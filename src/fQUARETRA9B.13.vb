@@ -14,7 +14,7 @@ Partial Public Class fQUARETRA9B
         sansSpace = Replace(s, " ", "")
     End Function
 
-    Private Function makejpgname(ByVal slink As String, x As Single) As String
+    Private Function makejpgname(ByVal slink As String, x As Double) As String
         Dim sdist As String
 
         makejpgname = "Link_0000.000.jpg"
@@ -35,7 +35,7 @@ Partial Public Class fQUARETRA9B
     Sub TakePhoto()
         Dim dirstr As String = fMain.tDataDirectoryData.Text & "\Video\Front\" & Trim(tLink.Text)
         Dim sName As String
-        Dim nameval As Single = Val(ltotalafstand.Text)
+        Dim nameval As Double = Val(ltotalafstand.Text)
 
         ' Each link gets its own folder.
         If Not Directory.Exists(dirstr) Then MkDir(dirstr)
@@ -53,9 +53,8 @@ Partial Public Class fQUARETRA9B
         ' Image.Save takes the path as is, so it gets the platform's separator.
         If fMain.VideoSourcePlayer1.IsRunning Then
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(Replace(dirstr & sName, "\", Path.DirectorySeparatorChar), fMain.jpgEncoder, fMain.myEncoderParameters)
+            tStatus.Text = "Captured Image to : " & dirstr & sName
         End If
-
-        tStatus.Text = "Captured Image to : " & dirstr & sName
     End Sub
 
     ''' <summary>
@@ -223,6 +222,7 @@ Partial Public Class fQUARETRA9B
             Using sr As New StreamReader(QUARETRA7DataDirectory_StatusFile)
                 Do While sr.Peek() <> -1
                     txsplit = Split(sansSpace(sr.ReadLine()), ",")
+                    If UBound(txsplit) < 8 Then Continue Do
                     If (Trim(txsplit(4)) = "QUARETRA9B" And Trim(txsplit(7)) = sStatus And Trim(txsplit(2)) = sansSpace(tVillageName.Text) And Trim(txsplit(3)) = sansSpace(slink)) Then
                         statusfile = Mid(fMain.tDataDirectoryData.Text, 1, pos - 1) & "\data\" & txsplit(8) & "\" & Trim(Replace(slink, "_", "#")) & "#QUARETRA9B#_" & sStatus & ".txt"
                         If File.Exists(statusfile) Then Exit Function
