@@ -354,7 +354,7 @@ Partial Public Class fBlock
     ''' <summary>
     ''' For example, link "R_12" at 1.25 gives "R_12_0001.250.jpg". A blank link uses "Link".
     ''' </summary>
-    Private Function makejpgname(ByVal slink As String, ByVal x As Single) As String
+    Private Function makejpgname(ByVal slink As String, ByVal x As Double) As String
 
         Dim jpgname As String = "Link_0000.000.jpg"
         If Trim(slink) = "" Then slink = "Link"
@@ -372,7 +372,7 @@ Partial Public Class fBlock
         Dim jpgname As String = "Link_0000.000.jpg"
         Dim bmpfullname As String = "Link_0000.000.bmp"
         Dim pngname As String = "Link_0000.000.png"
-        Dim pknum As Single = 0
+        Dim pknum As Double = 0
 
 
         photo_path = photo_path & Trim(tLink.Text)
@@ -403,9 +403,8 @@ Partial Public Class fBlock
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & bmpfullname, ImageFormat.Bmp)
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & pngname, ImageFormat.Png)
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, fMain.jpgEncoder, fMain.myEncoderParameters)
+            tStatus.Text = "Captured Image to : " & photo_path & jpgname
         End If
-
-        tStatus.Text = "Captured Image to : " & photo_path & jpgname
 
     End Sub
 
