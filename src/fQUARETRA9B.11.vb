@@ -369,12 +369,15 @@ Partial Public Class fQUARETRA9B
                     sLine = oRead.ReadLine()
                     ' Blank lines are dropped from the rewritten new-style list.
                     If Trim(sLine) = "" Then Continue While
-                    ' Every non-blank line must have at least four fields for this comparison.
+                    ' Lines of fewer than four fields are kept as they are.
                     sDataa = Split(sansSpace(sLine), ",")
 
                     ' A matching line is held back and written again at the end. With several
                     ' matches only the last is kept, so they collapse into one line.
-                    If Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
+                    If UBound(sDataa) < 3 Then
+                        oWrite.WriteLine(sLine)
+                        Continue While
+                    ElseIf Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
                         bEvent = True
                         bNewstyle = True
                         sDataOld = sLine
@@ -428,11 +431,12 @@ Partial Public Class fQUARETRA9B
 
                     While oRead.Peek <> -1
                         sLine = oRead.ReadLine()
-                        ' Blank lines are not skipped here, so every line must have at least four
-                        ' fields.
+                        ' Lines of fewer than four fields, blank ones included, are kept as they are.
                         sDataa = Split(sansSpace(sLine), ",")
 
-                        If Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
+                        If UBound(sDataa) < 3 Then
+                            oWrite.WriteLine(sLine)
+                        ElseIf Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
                             bEvent = True
                         Else
                             oWrite.WriteLine(sLine)
