@@ -17,7 +17,7 @@ Partial Public Class fQUARETRA9D
     ''' <summary>
     ''' For example, link "R_12" at 1.25 gives "R_12_0001.250.jpg". A blank link uses "Link".
     ''' </summary>
-    Private Function makejpgname(ByVal slink As String, ByVal x As Single) As String
+    Private Function makejpgname(ByVal slink As String, ByVal x As Double) As String
         If Trim(slink) = "" Then slink = "Link"
         makejpgname = slink & "_" & Format(x, "0000.000") & ".jpg"
     End Function
@@ -30,7 +30,7 @@ Partial Public Class fQUARETRA9D
         Dim dirstr As String = fMain.tDataDirectoryData.Text & "\Video\Front\" & Trim(tLink.Text)
         Dim sName As String
         ' "Survey not Started" gives Val 0, so names start from 0 before a survey runs.
-        Dim nameval As Single = Val(ltotalafstand.Text)
+        Dim nameval As Double = Val(ltotalafstand.Text)
 
         ' CreateDirectory makes every missing level, each link gets its own folder.
         Directory.CreateDirectory(dirstr)
@@ -217,6 +217,7 @@ Partial Public Class fQUARETRA9D
             Using sr As New StreamReader(fn)
                 Do While sr.Peek() <> -1
                     txsplit = Split(sansSpace(sr.ReadLine()), ",")
+                    If UBound(txsplit) < 8 Then Continue Do
                     If (Trim(txsplit(4)) = "QUARETRA9D" And Trim(txsplit(7)) = status And Trim(txsplit(2)) = sansSpace(tVillageName.Text) And Trim(txsplit(3)) = sansSpace(slink)) Then
                         savedfilename = Mid(fMain.tDataDirectoryData.Text, 1, pos - 1) & "\data\" & txsplit(8) & "\" & Trim(Replace(slink, "_", "#")) & "#QUARETRA9D#_" & status & ".txt"
                         If File.Exists(savedfilename) Then Exit Function
