@@ -400,12 +400,14 @@ Partial Public Class fQUARETRA9D
                         Continue While
                     End If
 
-                    ' Every non-blank line needs at least four comma fields. A line is matched on
-                    ' district, municipality, village and link, both sides without spaces.
+                    ' Lines of fewer than four comma fields are kept as they are. A line is matched
+                    ' on district, municipality, village and link, both sides without spaces.
                     adminfields = Split(sansSpace(l1), ",")
 
                     ' remove any to be added
-                    If Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
+                    If UBound(adminfields) < 3 Then
+                        sw3.WriteLine(l1)
+                    ElseIf Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
                         lex = True
                         lekkerso = True
                         ' All matching lines are dropped and only the last one is kept in rows. So
@@ -463,8 +465,11 @@ Partial Public Class fQUARETRA9D
                         l1 = sr2.ReadLine()
                         adminfields = Split(sansSpace(l1), ",")
 
-                        ' remove any to be added
-                        If Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
+                        ' remove any to be added; lines of fewer than four fields, blank ones
+                        ' included, are kept as they are
+                        If UBound(adminfields) < 3 Then
+                            sw4.WriteLine(l1)
+                        ElseIf Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
                             lex = True
                         Else
                             sw4.WriteLine(l1)
