@@ -14,7 +14,7 @@ Partial Public Class fQUARETRA9E
         sansSpace = Replace(s, " ", "")
     End Function
 
-    Private Function makejpgname(ByVal slink As String, ByVal x As Single) As String
+    Private Function makejpgname(ByVal slink As String, ByVal x As Double) As String
         makejpgname = "Link_0000.000.jpg"
         If Trim(slink) = "" Then slink = "Link"
         ' "ABC_010" with 12.5 gives "ABC_010_0012.500.jpg".
@@ -29,7 +29,7 @@ Partial Public Class fQUARETRA9E
         Dim dirstr As String = fMain.tDataDirectoryData.Text & "\Video\Front\" & Trim(tLink.Text)
         Dim sName As String = "Link_0000.000.jpg"
         ' Val gives 0 while the label reads "Survey not Started".
-        Dim nameval As Single = Val(ltotalafstand.Text)
+        Dim nameval As Double = Val(ltotalafstand.Text)
 
         ' CreateDirectory makes every missing level, Video and Front included.
         Directory.CreateDirectory(dirstr)
@@ -45,9 +45,8 @@ Partial Public Class fQUARETRA9E
 
         If fMain.VideoSourcePlayer1.IsRunning Then
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(dirstr & sName, fMain.jpgEncoder, fMain.myEncoderParameters)
+            tStatus.Text = "Captured Image to : " & dirstr & sName
         End If
-
-        tStatus.Text = "Captured Image to : " & dirstr & sName
     End Sub
 
     Private Sub ButPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButPhoto.Click
