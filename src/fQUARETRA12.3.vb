@@ -326,9 +326,11 @@ Partial Public Class fQUARETRA12
                         ' Blank lines are dropped from the rewritten file.
                         If Trim(cline) = "" Then Continue Do
                         splitline = Split(sansSpace(cline), ",")
-                        ' Each non-blank line must have at least four comma fields. Both sides
+                        ' Lines of fewer than four comma fields are kept as they are. Both sides
                         ' are compared without spaces.
-                        If Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
+                        If UBound(splitline) < 3 Then
+                            writerA.WriteLine(cline)
+                        ElseIf Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
                             ' If several lines match this link, all of them are dropped and only
                             ' the last is kept in lfoundline, so duplicates collapse into one
                             ' rewritten line.
@@ -373,11 +375,13 @@ Partial Public Class fQUARETRA12
                         Dim writerA As New System.IO.StreamWriter(afilename)
                         Do While readerA.Peek <> -1
                             cline = readerA.ReadLine
-                            ' Every line here is split, including blank ones and the header, so
-                            ' each one needs at least four comma fields.
+                            ' Lines of fewer than four comma fields, blank ones included, are
+                            ' kept as they are.
                             splitline = Split(sansSpace(cline), ",")
                             ' dm , lm , dorp , link , Quaretra, from, to , status , datum
-                            If Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
+                            If UBound(splitline) < 3 Then
+                                writerA.WriteLine(cline)
+                            ElseIf Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
                                 lfound = True
                             Else
                                 writerA.WriteLine(cline)
