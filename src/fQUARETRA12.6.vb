@@ -59,10 +59,10 @@ Partial Public Class fQUARETRA12
                         Do While sr.Peek() <> -1
                             s = sr.ReadLine()
                             txsplit = Split(sansSpace(s), ",")
-                            ' Every status line must split into at least eight fields, because
-                            ' fields 2, 3, 4 and 7 are read on every line; "And" does not
-                            ' short-circuit. Field 2 is the village, 3 the link, 4 the form, 7 the
-                            ' state and 8 the folder under \data.
+                            If UBound(txsplit) < 8 Then Continue Do
+                            ' Lines with fewer than nine fields, blank ones included, are skipped.
+                            ' Field 2 is the village, 3 the link, 4 the form, 7 the state and 8
+                            ' the folder under \data.
                             If (Trim(txsplit(4)) = "QUARETRA12" And Trim(txsplit(7)) = "DONE" And Trim(txsplit(2)) = sansSpace(tVillageName.Text) And Trim(txsplit(3)) = SLinkPrior) Then
                                 bFoundValidData = True
 
@@ -82,6 +82,7 @@ Partial Public Class fQUARETRA12
                         Do While sr.Peek() <> -1
                             s = sr.ReadLine()
                             txsplit = Split(sansSpace(s), ",")
+                            If UBound(txsplit) < 8 Then Continue Do
                             If (Trim(txsplit(4)) = "QUARETRA12" And Trim(txsplit(7)) = "PART" And Trim(txsplit(2)) = sansSpace(tVillageName.Text) And Trim(txsplit(3)) = SLinkPrior) Then
                                 bFoundValidData = True
 
@@ -426,6 +427,7 @@ nextline:
                 Do While sr.Peek() <> -1
                     s = sr.ReadLine()
                     txsplit = Split(sansSpace(s), ",")
+                    If UBound(txsplit) < 8 Then Continue Do
                     ' Same two-pass lookup as for the prior link: a DONE record first, then PART,
                     ' matched on the current link.
                     If (Trim(txsplit(4)) = "QUARETRA12" And Trim(txsplit(7)) = "DONE" And Trim(txsplit(2)) = sansSpace(tVillageName.Text) And Trim(txsplit(3)) = sansSpace(tLink.Text)) Then
@@ -442,6 +444,7 @@ nextline:
                 Do While sr.Peek() <> -1
                     s = sr.ReadLine()
                     txsplit = Split(sansSpace(s), ",")
+                    If UBound(txsplit) < 8 Then Continue Do
                     If (Trim(txsplit(4)) = "QUARETRA12" And Trim(txsplit(7)) = "PART" And Trim(txsplit(2)) = sansSpace(tVillageName.Text) And Trim(txsplit(3)) = sansSpace(tLink.Text)) Then
                         bFoundValidData = True
 
