@@ -254,9 +254,10 @@ L2:
                     sLink = reader.ReadLine
                     If Trim(sLink) = "" Then
                     Else
-                        ' Each row needs at least 8 comma-separated fields. Only rows for the
-                        ' current district and curLM are kept.
+                        ' Rows of fewer than 8 comma-separated fields are skipped. Only rows for
+                        ' the current district and curLM are kept.
                         s1 = Split(sansSpace(sLink), ",")
+                        If UBound(s1) < 7 Then Continue While
                         If Trim(s1(0)) = curDistrict And Trim(s1(1)) = curLM Then ListStatus.Items.Add(s1(3) & "," & s1(7))
                     End If
                 End If
@@ -275,11 +276,12 @@ L2:
                     sLink = reader.ReadLine
                     If Trim(sLink) = "" Then
                     Else
-                        ' Each row needs at least 13 fields. A matching row becomes a two-vertex
+                        ' Rows of fewer than 13 fields are skipped. A matching row becomes a two-vertex
                         ' link from fields 9,10 to 11,12 as latitude, longitude. Val gives 0 for
                         ' non-numeric text. These rows come after the extent is computed, so they
                         ' do not widen the map.
                         s1 = Split(sansSpace(sLink), ",")
+                        If UBound(s1) < 12 Then Continue While
                         If Trim(s1(0)) = curDistrict And Trim(s1(1)) = curLM Then
                             ListStatusNew.Items.Add(s1(3) & "," & s1(7) & "," & s1(9) & "," & s1(10) & "," & s1(11) & "," & s1(12))
                             nLinks = nLinks + 1
