@@ -355,6 +355,28 @@ Public Class Q12Tests
                End Sub)
     End Sub
 
+    ''' <summary>A blank line in StatusA.txt neither stops the save and NEXT nor is lost.</summary>
+    <Fact>
+    Public Sub BlankStatusLineDoesNotStopTheSaveOrNext()
+        Ui.Run(Sub()
+                   Dim status = Path.Combine(Application.StartupPath, "StatusA.txt")
+                   Dim before As String() = If(File.Exists(status), File.ReadAllLines(status), Nothing)
+                   Try
+                       Dim q = Open("Q12B")
+                       File.AppendAllLines(status, {""})
+                       PickLink(q, "Q12B_010")
+                       Answer(q, "1.300")
+                       Assert.Empty(Save(q))
+                       Assert.Equal({"VHEMBE,MAKHADO," & Village & ",Q12B_010,QUARETRA12,0.000,1.300,DONE," & Today()}, StatusLines("Q12B_010"))
+                       Assert.Equal("Q12B_020", q.tLink.Text)
+                       Assert.Contains("", File.ReadAllLines(status))
+                       Done()
+                   Finally
+                       If before Is Nothing Then File.Delete(status) Else File.WriteAllLines(status, before)
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub ReopenedLinkShowsItsAnswersAndThePreviousLinksEndAsStart()
         Ui.Run(Sub()
