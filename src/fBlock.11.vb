@@ -270,14 +270,15 @@ Partial Public Class fBlock
         Dim basedir As String = ""
         Dim tPartFull As String = ""
 
-        ' Columns used: 2 village, 3 link, 4 survey type, 7 status, 8 folder. Every line must have
-        ' at least nine fields. Both sides are compared after sansSpace, so embedded spaces are
-        ' ignored.
+        ' Columns used: 2 village, 3 link, 4 survey type, 7 status, 8 folder. Lines with fewer
+        ' than nine fields, blank ones included, are skipped. Both sides are compared after
+        ' sansSpace, so embedded spaces are ignored.
         If System.IO.File.Exists(fn) Then
             Using reader As IO.StreamReader = New IO.StreamReader(fn)
                 Do While reader.Peek <> -1
                     status = reader.ReadLine()
                     contents = Split(sansSpace(status), ",")
+                    If UBound(contents) < 8 Then Continue Do
                     If Trim(contents(4)) = "TMHBP" And Trim(contents(7)) = "DONE" And Trim(contents(2)) = sansSpace(tVillageName.Text) And Trim(contents(3)) = sansSpace(tLink.Text) Then
                         bhasfile = True
                         sInventoryFolder = contents(8)
@@ -292,6 +293,7 @@ Partial Public Class fBlock
                     Do While reader.Peek <> -1
                         status = reader.ReadLine()
                         contents = Split(sansSpace(status), ",")
+                        If UBound(contents) < 8 Then Continue Do
                         If Trim(contents(4)) = "TMHBP" And Trim(contents(7)) = "PART" And Trim(contents(2)) = sansSpace(tVillageName.Text) And Trim(contents(3)) = sansSpace(tLink.Text) Then
                             bhasfile = True
                             sInventoryFolder = contents(8)
@@ -352,7 +354,7 @@ Partial Public Class fBlock
     ''' <summary>
     ''' For example, link "R_12" at 1.25 gives "R_12_0001.250.jpg". A blank link uses "Link".
     ''' </summary>
-    Private Function makejpgname(ByVal slink As String, ByVal x As Single) As String
+    Private Function makejpgname(ByVal slink As String, ByVal x As Double) As String
 
         Dim jpgname As String = "Link_0000.000.jpg"
         If Trim(slink) = "" Then slink = "Link"
@@ -370,7 +372,7 @@ Partial Public Class fBlock
         Dim jpgname As String = "Link_0000.000.jpg"
         Dim bmpfullname As String = "Link_0000.000.bmp"
         Dim pngname As String = "Link_0000.000.png"
-        Dim pknum As Single = 0
+        Dim pknum As Double = 0
 
 
         photo_path = photo_path & Trim(tLink.Text)
@@ -398,12 +400,11 @@ Partial Public Class fBlock
         pngname = Replace(jpgname, ".jpg", ".png")
 
         If fMain.VideoSourcePlayer1.IsRunning Then
-            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, ImageFormat.Bmp)
-            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, ImageFormat.Png)
+            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & bmpfullname, ImageFormat.Bmp)
+            fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & pngname, ImageFormat.Png)
             fMain.VideoSourcePlayer1.GetCurrentVideoFrame().Save(photo_path & jpgname, fMain.jpgEncoder, fMain.myEncoderParameters)
+            tStatus.Text = "Captured Image to : " & photo_path & jpgname
         End If
-
-        tStatus.Text = "Captured Image to : " & photo_path & jpgname
 
     End Sub
 

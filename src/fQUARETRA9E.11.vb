@@ -96,6 +96,8 @@ Partial Public Class fQUARETRA9E
             ' value.
             tTexture = ""
             tVoids = ""
+            ttRoadType = ""
+            tMoist = ""
             tALActive = ""
             tRouteClass = ""
             tTraffic = ""
@@ -298,6 +300,10 @@ Partial Public Class fQUARETRA9E
                 tSAProblem = ""
                 tDOProblem = ""
                 tDSProblem = ""
+                tTrafficibility = ""
+                tSafety = ""
+                tDrainageOn = ""
+                tDrainageSide = ""
 
 
 
@@ -482,6 +488,7 @@ Partial Public Class fQUARETRA9E
                 srRCSV = New StreamReader(aFileToEmptyRenameToTemp)
                 swRCSV = New StreamWriter(aFileForNewTextFile)
                 ' Blank lines are dropped from StatusNewA.txt rather than copied.
+                Try
                 While srRCSV.Peek <> -1
                     aLine1 = srRCSV.ReadLine()
                     If Trim(aLine1) = "" Then Continue While
@@ -515,8 +522,10 @@ Partial Public Class fQUARETRA9E
                 End If
 
 
-                srRCSV.Close()
-                swRCSV.Close()
+                Finally
+                    srRCSV.Close()
+                    swRCSV.Close()
+                End Try
             End If
             ' When the link already has a row in StatusNewA.txt, StatusA.txt is left untouched.
             If FoundRecord = True Then GoTo SkipNewDoneStuff
@@ -544,8 +553,10 @@ Partial Public Class fQUARETRA9E
 
                 srCSV = New StreamReader(aFileToEmptyRenameToTemp)
                 swCSV = New StreamWriter(aFileForNewTextFile)
+                Try
                 While srCSV.Peek <> -1
                     aLine = srCSV.ReadLine()
+                    If Trim(aLine) = "" Then Continue While
                     Parse = Split(sansSpace(aLine), ",")
                     If Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
                        Trim(Parse(1)) = sansSpace(tLM.Text) And _
@@ -562,8 +573,10 @@ Partial Public Class fQUARETRA9E
                 swCSV.WriteLine(aLine)
 
 
-                srCSV.Close()
-                swCSV.Close()
+                Finally
+                    srCSV.Close()
+                    swCSV.Close()
+                End Try
             End If
 
 ' Both status paths meet here, and the distance counters are zeroed whatever the save status was.

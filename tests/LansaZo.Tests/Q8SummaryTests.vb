@@ -34,6 +34,43 @@ Public Class Q8SummaryTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' With the window set to start at this minute, the running timer stores nothing while the
+    ''' start hour is another hour, and a 15-second row holds the counts made in its own 15 seconds.
+    ''' </summary>
+    <Fact>
+    Public Sub TrafficCountRowHoldsItsOwnFifteenSecondsInTheStartHourOnly()
+        Ui.Run(Sub()
+                   LansaZo.My.MyProject.Forms.fQUARETRA8 = Nothing
+                   Dim q8 = OpenCount()
+                   Dim setStart = Sub(h As Integer, m As Integer)
+                                      GetType(LansaZo.fQUARETRA8).GetField("startHour", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(q8, h)
+                                      GetType(LansaZo.fQUARETRA8).GetField("startMinute", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(q8, m)
+                                  End Sub
+                   Try
+                       q8.rbFL.Checked = True
+                       Ui.Pump(Function() Now.Second Mod 15 <= 8, 8000)
+                       Dim t0 As Date = Now
+                       Dim slot As Integer = t0.Second \ 15 + 1
+                       setStart(t0.Hour + 1, t0.Minute)
+                       q8.butReset.PerformClick()
+                       Click(q8.PicLV)
+                       Ui.Pump(Function() False, 1500)
+                       Assert.Equal("1", q8.tLV_FL.Text)
+                       setStart(t0.Hour, t0.Minute)
+                       Ui.Pump(Function() q8.tLV_FL.Text = "0", 1500)
+                       Click(q8.PicLV)
+                       Click(q8.PicLV)
+                       Ui.Pump(Function() Now.Second \ 15 + 1 <> slot, 16000)
+                       Ui.Pump(Function() False, 1500)
+                       Dim row() As String = Split(CStr(q8.ListReport.Items(1 + slot)), Chr(9))
+                       Assert.Equal({"1", "2"}, {row(1), row(2)})
+                   Finally
+                       LansaZo.My.MyProject.Forms.fQUARETRA8 = Nothing
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TrafficCountGpsFillsTheGpsBoxOrSaysTheUnitIsNotConnected()
         Ui.Run(Sub()
@@ -184,6 +221,36 @@ Public Class Q8SummaryTests
                        Assert.True(File.Exists(Path.Combine(s.RootPath, "TS", "Data", "2026", "Limpopo", "VHEMBE", "MAKHADO", "Elim", "R12_020", "Video", "Front", "R12_020_0000.000.jpg")))
                        s.butBuildDatabase.PerformClick()
                        Assert.Contains(s.RootPath & "TS Existed", s.List1.Items.Cast(Of String)())
+                   Finally
+                       s.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A second tree build lists each folder once, and a log without a VCI, read after logs with
+    ''' one, is banded as the worst condition, as the first log read would be.
+    ''' </summary>
+    <Fact>
+    Public Sub SummaryQuaretra9CountsEachFileOnceAndBandsALogWithoutVciAsWorst()
+        Ui.Run(Sub()
+                   Dim root = WriteSurveyTree()
+                   Dim late = Path.Combine(root, "data", "2026-12-01", "late")
+                   Directory.CreateDirectory(late)
+                   File.WriteAllLines(Path.Combine(late, "R12#050#QUARETRA9D#_DONE.txt"), {"Local Municipality=THULAMELA", "Start km=0.000", "End km=1.000"})
+                   Ui.Main().butSummary9.PerformClick()
+                   Dim s = LansaZo.My.MyProject.Forms.fSummaryQUARETRA9
+                   Try
+                       s.tMainPath.Text = root
+                       s.butGetTreeStructure.PerformClick()
+                       s.butGetTreeStructure.PerformClick()
+                       s.butGo.PerformClick()
+                       Assert.Equal(4, s.ListFiles.Items.Count)
+                       s.ButSummary.PerformClick()
+                       Dim rows = s.List1.Items.Cast(Of String)().ToList()
+                       Assert.Contains("MAKHADO  0.000  2.500  0.000", rows)
+                       Dim q9 = rows.IndexOf("QUARETRA9")
+                       Assert.Equal("THULAMELA  0.000  0.000  0.000  0.000  1.000", rows(q9 + 5))
                    Finally
                        s.Close()
                    End Try
