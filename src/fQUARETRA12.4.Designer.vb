@@ -1,4 +1,0 @@
-Partial Class fQUARETRA12
-    Inherits System.Windows.Forms.Form
-
-End Class
