@@ -446,7 +446,7 @@ Public Class Q9BTests
                End Sub)
     End Sub
 
-    ' --- slips the issue names ---
+    ' --- slips in single rules ---
 
     <Fact>
     Public Sub DeformationShovingDegreeIsSavedAsTheDegree()
