@@ -1,7 +1,8 @@
 ' Stand-in for AForge.Video (the video source interface and its frame event) and
 ' AForge.Video.DirectShow (the list of capture devices and the capture device), which reach a
-' camera through DirectShow on Windows. Here the one "device" draws its frames: a picture with the
-' device name, the time and a moving bar, about ten frames a second, so photos are real images.
+' camera through DirectShow on Windows. Here the one "device" draws its frames: a moving bar and a
+' bar as long as the seconds of the time, about ten frames a second, so photos are real images. It
+' draws no text: font drawing on this thread beside the forms' own crashed Mono's runtime.
 Namespace AForge.Video
     Public Class NewFrameEventArgs
         Inherits EventArgs
@@ -79,15 +80,13 @@ Namespace AForge.Video.DirectShow
 
         Private Sub Run()
             Dim n As Integer = 0
-            Using f As New Font(FontFamily.GenericSansSerif, 28, FontStyle.Bold)
+            Using orange As New SolidBrush(Color.Orange), yellow As New SolidBrush(Color.Yellow)
                 Do Until bStop
                     Using bmp As New Bitmap(640, 480)
                         Using g As Graphics = Graphics.FromImage(bmp)
                             g.Clear(Color.FromArgb(40, 60, 90))
-                            g.FillRectangle(Brushes.Orange, (n * 8) Mod 640, 300, 40, 120)
-                            g.DrawString(sMoniker, f, Brushes.White, 20, 40)
-                            g.DrawString(Now.ToString("yyyy-MM-dd HH:mm:ss.fff"), f, Brushes.Yellow, 20, 120)
-                            g.DrawString("frame " & n, f, Brushes.White, 20, 200)
+                            g.FillRectangle(orange, (n * 8) Mod 640, 300, 40, 120)
+                            g.FillRectangle(yellow, 20, 120, 10 * Now.Second + 10, 40)
                         End Using
                         RaiseEvent NewFrame(Me, New AForge.Video.NewFrameEventArgs(bmp))
                     End Using
