@@ -252,9 +252,7 @@ Partial Public Class fBlock
                     ' Lines of fewer than four comma fields, blank ones included, are kept as
                     ' they are. The header row is kept unless its first four fields equal the
                     ' current district, municipality, village and link, spaces stripped.
-                    If UBound(v11) < 3 Then
-                        sw2.WriteLine(v7)
-                    ElseIf Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text) Then
+                    If UBound(v11) >= 3 AndAlso (Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text)) Then
                         ' this is the entry we need to replace
                         vFound = True
                     Else

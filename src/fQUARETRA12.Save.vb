@@ -328,9 +328,7 @@ Partial Public Class fQUARETRA12
                         splitline = Split(sansSpace(cline), ",")
                         ' Lines of fewer than four comma fields are kept as they are. Both sides
                         ' are compared without spaces.
-                        If UBound(splitline) < 3 Then
-                            writerA.WriteLine(cline)
-                        ElseIf Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
+                        If UBound(splitline) >= 3 AndAlso (Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text)) Then
                             ' If several lines match this link, all of them are dropped and only
                             ' the last is kept in lfoundline, so duplicates collapse into one
                             ' rewritten line.
@@ -379,9 +377,7 @@ Partial Public Class fQUARETRA12
                             ' kept as they are.
                             splitline = Split(sansSpace(cline), ",")
                             ' dm , lm , dorp , link , Quaretra, from, to , status , datum
-                            If UBound(splitline) < 3 Then
-                                writerA.WriteLine(cline)
-                            ElseIf Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text) Then
+                            If UBound(splitline) >= 3 AndAlso (Trim(splitline(0)) = sansSpace(tDistrict.Text) And Trim(splitline(1)) = sansSpace(tLM.Text) And Trim(splitline(2)) = sansSpace(tVillageName.Text) And Trim(splitline(3)) = sansSpace(tLink.Text)) Then
                                 lfound = True
                             Else
                                 writerA.WriteLine(cline)

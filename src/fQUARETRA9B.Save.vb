@@ -374,10 +374,7 @@ Partial Public Class fQUARETRA9B
 
                     ' A matching line is held back and written again at the end. With several
                     ' matches only the last is kept, so they collapse into one line.
-                    If UBound(sDataa) < 3 Then
-                        oWrite.WriteLine(sLine)
-                        Continue While
-                    ElseIf Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
+                    If UBound(sDataa) >= 3 AndAlso (Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text)) Then
                         bEvent = True
                         bNewstyle = True
                         sDataOld = sLine
@@ -434,9 +431,7 @@ Partial Public Class fQUARETRA9B
                         ' Lines of fewer than four fields, blank ones included, are kept as they are.
                         sDataa = Split(sansSpace(sLine), ",")
 
-                        If UBound(sDataa) < 3 Then
-                            oWrite.WriteLine(sLine)
-                        ElseIf Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text) Then
+                        If UBound(sDataa) >= 3 AndAlso (Trim(sDataa(0)) = sansSpace(tDistrict.Text) And Trim(sDataa(1)) = sansSpace(tLM.Text) And Trim(sDataa(2)) = sansSpace(tVillageName.Text) And Trim(sDataa(3)) = sansSpace(tLink.Text)) Then
                             bEvent = True
                         Else
                             oWrite.WriteLine(sLine)

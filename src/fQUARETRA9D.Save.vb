@@ -405,9 +405,7 @@ Partial Public Class fQUARETRA9D
                     adminfields = Split(sansSpace(l1), ",")
 
                     ' remove any to be added
-                    If UBound(adminfields) < 3 Then
-                        sw3.WriteLine(l1)
-                    ElseIf Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
+                    If UBound(adminfields) >= 3 AndAlso (Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text)) Then
                         lex = True
                         lekkerso = True
                         ' All matching lines are dropped and only the last one is kept in rows. So
@@ -467,9 +465,7 @@ Partial Public Class fQUARETRA9D
 
                         ' remove any to be added; lines of fewer than four fields, blank ones
                         ' included, are kept as they are
-                        If UBound(adminfields) < 3 Then
-                            sw4.WriteLine(l1)
-                        ElseIf Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text) Then
+                        If UBound(adminfields) >= 3 AndAlso (Trim(adminfields(0)) = sansSpace(tDistrict.Text) And Trim(adminfields(1)) = sansSpace(tLM.Text) And Trim(adminfields(2)) = sansSpace(tVillageName.Text) And Trim(adminfields(3)) = sansSpace(tLink.Text)) Then
                             lex = True
                         Else
                             sw4.WriteLine(l1)
