@@ -52,12 +52,10 @@ Namespace AForge.Video.DirectShow
         Implements AForge.Video.IVideoSource
 
         Public Event NewFrame As AForge.Video.NewFrameEventHandler Implements AForge.Video.IVideoSource.NewFrame
-        Private ReadOnly sMoniker As String
         Private oThread As Threading.Thread
         Private bStop As Boolean
 
         Public Sub New(ByVal deviceMoniker As String)
-            sMoniker = deviceMoniker
         End Sub
 
         Public ReadOnly Property IsRunning As Boolean Implements AForge.Video.IVideoSource.IsRunning
