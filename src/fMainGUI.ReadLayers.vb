@@ -54,7 +54,7 @@ Partial Public Class fMainGUI
                             NRoads(nNRoads, 0) = nRoadsVert
                             ' For a part with Begins 1 and Ends 5 whose first vertex lands at
                             ' global index 11, the stored range is 11 to 15.
-                            NRoads(nNRoads, 1) = nRoadsVert + .Parts(j).Ends - 1
+                            NRoads(nNRoads, 1) = nRoadsVert + .Parts(j).Ends - .Parts(j).Begins
                             Name = CStr(.ShapeFields(iname).Value)
                             If Trim(Name) = "" Then Name = "Empty"
                             ListNRoads.Items.Add(Name & vbTab & vbTab & " :" & CStr(nLinks))
@@ -183,7 +183,7 @@ Partial Public Class fMainGUI
                                 If k = .Parts(j).Begins Then
                                     nRAL += 1
                                     RAL(nRAL, 0) = nRALVert
-                                    RAL(nRAL, 1) = nRALVert + .Parts(j).Ends - 1
+                                    RAL(nRAL, 1) = nRALVert + .Parts(j).Ends - .Parts(j).Begins
                                     Name = CStr(.ShapeFields(iname).Value)
                                     If Trim(Name) = "" Then Name = "Empty"
                                     ListRAL.Items.Add(Name & vbTab & vbTab & " :" & CStr(nLinks))
@@ -245,7 +245,7 @@ Partial Public Class fMainGUI
                         If k = .Parts(j).Begins Then
                             nLM += 1
                             LM(nLM, 0) = nLMVert
-                            LM(nLM, 1) = nLMVert + .Parts(j).Ends - 1
+                            LM(nLM, 1) = nLMVert + .Parts(j).Ends - .Parts(j).Begins
                             Name = CStr(.ShapeFields(iname).Value)
                             If Trim(Name) = "" Then Name = "Empty"
                             ListLM.Items.Add(Name & vbTab & vbTab & " :" & CStr(nLinks))
@@ -290,6 +290,9 @@ Partial Public Class fMainGUI
             End If
         End If
 
+        ' The button stays disabled while the layers and ReadData run, so a second click handled
+        ' during DoEvents cannot start another read.
+        butRedraw.Enabled = False
         ' Each optional layer is read only when ticked and its file exists; a missing layer file
         ' is skipped with no message.
         If cshpLMBorders.Checked Then
@@ -316,9 +319,6 @@ Partial Public Class fMainGUI
                 ReadDataPlaces(shpa, bErr)
             End If
         End If
-        ' The button stays disabled while ReadData runs, so a second click handled during DoEvents
-        ' cannot start another read.
-        butRedraw.Enabled = False
         Application.DoEvents()
 
         Me.Cursor = Cursors.WaitCursor

@@ -460,7 +460,7 @@ L2:
                                 If x0 = .Parts.Item(i).Begins Then
                                     nPlaces = nPlaces + 1
                                     Places(nPlaces, 0) = nPlacesVert
-                                    Places(nPlaces, 1) = nPlacesVert + .Parts.Item(i).Ends - 1
+                                    Places(nPlaces, 1) = nPlacesVert + .Parts.Item(i).Ends - .Parts.Item(i).Begins
                                     stemp = .ShapeFields.Item(nherelinkname).Value
                                     If Trim(stemp) = "" Then stemp = "Empty"
                                     ListPlaces.Items.Add(stemp & vbTab & vbTab & " :" & nPlaces)

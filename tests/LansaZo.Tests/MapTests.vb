@@ -216,6 +216,44 @@ Public Class MapTests
                End Sub)
     End Sub
 
+    ''' <summary>Slip: a later part of a multi-part record got an end index of its start plus the record's absolute end.</summary>
+    <Fact>
+    Public Sub ReadKeepsEachPartOfAMultiPartRecordToItsOwnVertices()
+        Ui.Run(Sub()
+                   Dim g = Open("QUARETRA12")
+                   Dim m = MapData.Write()
+                   Dim gf As New NetTopologySuite.Geometries.GeometryFactory()
+                   Dim line = Function(lat As Double) gf.CreateLineString({New NetTopologySuite.Geometries.Coordinate(27.63, lat), New NetTopologySuite.Geometries.Coordinate(27.64, lat), New NetTopologySuite.Geometries.Coordinate(27.65, lat)})
+                   Dim lines = gf.CreateMultiLineString({line(-23.66), line(-23.62)})
+                   Dim rings = gf.CreateMultiPolygon({MapData.Ring(-23.69, 27.59, -23.6, 27.68), MapData.Ring(-23.6, 27.68, -23.51, 27.77)})
+                   MapData.WriteShp(Path.Combine(m.Folder, m.District & "-LM.shp"), "S12_NAME", m.LM, rings)
+                   MapData.WriteShp(Path.Combine(m.Folder, m.District & "-NROADS.shp"), "ROAD_LINK1", "N11", lines)
+                   MapData.WriteShp(Path.Combine(m.Folder, m.District & "-RALROADS.shp"), "ROAD_LINK1", "D3500", lines)
+                   MapData.WriteShp(Path.Combine(m.Folder, m.District & "-PLACES.shp"), "TOWN_NAME", m.Village, rings)
+                   g.butRedraw.PerformClick()
+                   ' The second part of each record starts after the first and holds as many vertices.
+                   For Each t In {"LM", "NRoads", "RAL", "Places"}
+                       Dim a = CType(GetType(fMainGUI).GetField(t, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g), Long(,))
+                       Assert.Equal(a(1, 1) + 1, a(2, 0))
+                       Assert.Equal(a(1, 1) - a(1, 0), a(2, 1) - a(2, 0))
+                   Next
+               End Sub)
+    End Sub
+
+    ''' <summary>Slip: READ was disabled only for the links, so a click while the layers loaded read again over them.</summary>
+    <Fact>
+    Public Sub ReadIsDisabledWhileTheLayersLoad()
+        Ui.Run(Sub()
+                   Dim g = Open("QUARETRA12")
+                   Dim enabled As New List(Of Boolean)
+                   AddHandler g.L1.TextChanged, Sub() enabled.Add(g.butRedraw.Enabled)
+                   g.butRedraw.PerformClick()
+                   Assert.NotEmpty(enabled)
+                   Assert.DoesNotContain(True, enabled)
+                   Assert.True(g.butRedraw.Enabled)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub ZoomInAndOutAroundTheClickWithTheirCursors()
         Ui.Run(Sub()
