@@ -200,7 +200,7 @@ Partial Public Class fBlock
                     ' dropped. If there are several, only the last one's trailing fields are
                     ' kept, so duplicates collapse into one row. Both sides are compared
                     ' without spaces.
-                    If Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text) Then
+                    If UBound(v11) >= 3 AndAlso (Trim(v11(0)) = sansSpace(tDistrict.Text) And Trim(v11(1)) = sansSpace(tLM.Text) And Trim(v11(2)) = sansSpace(tVillageName.Text) And Trim(v11(3)) = sansSpace(tLink.Text)) Then
                         ' this is the entry we need to replace
                         vFound = True : vNeedToAdd = True : vreadline = v7
                     Else

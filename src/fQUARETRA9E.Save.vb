@@ -496,10 +496,10 @@ Partial Public Class fQUARETRA9E
                     ' A row matches on its first four fields: district, local municipality,
                     ' village and link, with spaces stripped on both sides. If several rows
                     ' match, all are dropped and only the last one is rewritten.
-                    If Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
+                    If UBound(Parse) >= 3 AndAlso (Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
                        Trim(Parse(1)) = sansSpace(tLM.Text) And _
                         Trim(Parse(2)) = sansSpace(tVillageName.Text) And _
-                        Trim(Parse(3)) = sansSpace(tLink.Text) Then
+                        Trim(Parse(3)) = sansSpace(tLink.Text)) Then
                         bFound = True
                         FoundRecord = True
                         aLine2 = aLine1
@@ -558,10 +558,10 @@ Partial Public Class fQUARETRA9E
                     aLine = srCSV.ReadLine()
                     If Trim(aLine) = "" Then Continue While
                     Parse = Split(sansSpace(aLine), ",")
-                    If Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
+                    If UBound(Parse) >= 3 AndAlso (Trim(Parse(0)) = sansSpace(tDistrict.Text) And _
                        Trim(Parse(1)) = sansSpace(tLM.Text) And _
                         Trim(Parse(2)) = sansSpace(tVillageName.Text) And _
-                        Trim(Parse(3)) = sansSpace(tLink.Text) Then
+                        Trim(Parse(3)) = sansSpace(tLink.Text)) Then
                         bFound = True
                     Else
                         swCSV.WriteLine(aLine)

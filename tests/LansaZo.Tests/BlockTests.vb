@@ -443,7 +443,7 @@ Public Class BlockTests
     ''' <summary>
     ''' A save on a link listed in StatusNewA.txt rewrites that row with the new status and keeps
     ''' the row's sLat, sLon, eLat and eLon, which the map reads as the link's position; the row
-    ''' matches although its names hold spaces.
+    ''' matches although its names hold spaces, and a short line in the list is passed over.
     ''' </summary>
     <Fact>
     Public Sub SaveKeepsTheStatusNewARowsPosition()
@@ -454,12 +454,13 @@ Public Class BlockTests
                        Dim b = OpenBlock()
                        Try
                            Dim r = NewRoad()
-                           File.AppendAllLines(fn, {"Test District,TestLM,Ga Molepo," & r & "_001,TMHBP,0.000,1.250,NEW,2020-01-01,-25.1,29.1,-25.2,29.2"})
+                           File.AppendAllLines(fn, {"x,y", "Test District,TestLM,Ga Molepo," & r & "_001,TMHBP,0.000,1.250,NEW,2020-01-01,-25.1,29.1,-25.2,29.2"})
                            PickOnMap(b, {r & "_001"}, 1, "Ga Molepo")
                            Save(b, Function(d) d.butPart)
                            Dim row = File.ReadAllLines(fn).Single(Function(l) l.Contains(r & "_001"))
                            Assert.Equal("Test District,TestLM,Ga Molepo," & r & "_001,TMHBP,0.000,1.250,NEW-PART," & Format(Now, "yyyy-MM-dd") & ",-25.1,29.1,-25.2,29.2", row)
                            Assert.Empty(StatusRows(r & "_001"))
+                           Assert.Contains("x,y", File.ReadAllLines(fn))
                        Finally
                            b.Close()
                        End Try

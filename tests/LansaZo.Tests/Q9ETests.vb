@@ -439,15 +439,17 @@ Public Class Q9ETests
                End Sub)
     End Sub
 
-    ''' <summary>Fails if a blank line in StatusA.txt stops the save or loses the other rows.</summary>
+    ''' <summary>Fails if a blank or short line in StatusA.txt or StatusNewA.txt stops the save or loses the other rows.</summary>
     <Fact>
     Public Sub BlankLineInTheStatusListDoesNotStopTheSave()
         Ui.Run(Sub()
                    Dim f = Open9E()
                    Dim road = SetMap("BLK", 1, 2)
-                   File.AppendAllLines(Startup("StatusA.txt"), {"CAPRICORN,POLOKWANE," & Village & "," & road & "_009,QUARETRA9E,0.000,0.100,DONE,2024-01-01", ""})
+                   File.AppendAllLines(Startup("StatusA.txt"), {"CAPRICORN,POLOKWANE," & Village & "," & road & "_009,QUARETRA9E,0.000,0.100,DONE,2024-01-01", "", "x," & road})
+                   File.AppendAllLines(Startup("StatusNewA.txt"), {"x," & road})
                    PickLink(f, road & "_001")
                    SaveDone(f)
+                   Assert.Contains("x," & road, File.ReadAllLines(Startup("StatusNewA.txt")))
                    Assert.EndsWith(",DONE," & Format(Now, "yyyy-MM-dd"), StatusRows(road & "_001").Single())
                    Assert.Single(StatusRows(road & "_009"))
                    Assert.Equal(road & "_002", f.tLink.Text)
