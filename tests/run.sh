@@ -22,13 +22,14 @@ cd tests/LansaZo.Tests/bin/Debug/net48
 # The runner sits next to LansaZo.exe, so Application.StartupPath is the program's folder.
 # A modal box that no test answers would wait for ever: a run is cut off after 25 minutes.
 # Mono 6.8's garbage collector now and then aborts the process (SIGABRT/SIGSEGV inside sgen while
-# the forms are built); a run that ends by a signal is started again, at most twice. Each run starts
-# from the shipped structure lists, which a test cut off in the middle would leave changed.
+# the forms are built); a larger nursery (fewer minor collections) makes that rarer, and a run that
+# ends by a signal is started again, at most twice. Each run starts from the shipped structure
+# lists, which a test cut off in the middle would leave changed.
 runner() {
   local rc
   for try in 1 2 3; do
     cp "$shapes"/*.txt Shapes/
-    LD_PRELOAD=$shim MONO_IOMAP=all LANG=C LC_ALL=C timeout 1500 mono --debug xunit.console.exe LansaZo.Tests.dll "$@" >run.log 2>&1
+    MONO_GC_PARAMS=nursery-size=64m LD_PRELOAD=$shim MONO_IOMAP=all LANG=C LC_ALL=C timeout 1500 mono --debug xunit.console.exe LansaZo.Tests.dll "$@" >run.log 2>&1
     rc=$?
     if [ $rc -le 128 ] || [ $rc -eq 137 ] || [ $try -eq 3 ]; then
       tee -a tests.log <run.log
